@@ -1,0 +1,4 @@
+Partial Class Form1
+    Inherits Global.DevComponents.DotNetBar.OfficeForm
+
+End Class
