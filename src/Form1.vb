@@ -11,7 +11,7 @@ Partial Public Class Form1
 
     Dim GeocodeXMLAddress As String = "http://maps.google.com/maps/api/geocode/xml?address="
     Dim gcadrAdd As String = "&sensor=true"
-    Dim QR_Attribute As String = ""
+    Public QR_Attribute As String = ""
 
     Public Sub New()
         InitializeComponent()

@@ -1,0 +1,141 @@
+' Stand-in for the outside servers that the program calls, all on this machine (127.0.0.1):
+' the update server (HTTPS, port 443, files of the folder www), the geocoder (HTTP, port 80,
+' the places of places.txt) and the mail server (SMTP, port 25, each mail saved as a file).
+' The host names of the program point here through /etc/hosts (see setup.sh).
+Imports System.IO
+Imports System.Net
+Imports System.Net.Security
+Imports System.Net.Sockets
+Imports System.Security.Authentication
+Imports System.Security.Cryptography.X509Certificates
+Imports System.Text
+Imports System.Threading
+
+Public Module Program
+
+    ''' <summary>Arguments: the certificate (.pfx) for HTTPS, the folder of the update files, the mail folder.</summary>
+    Sub Main(args As String())
+        Start(args(0), args(1), args(2))
+        Console.WriteLine("Stand-in servers are running on 127.0.0.1 (ports 80, 443, 25).")
+        Thread.Sleep(Timeout.Infinite)
+    End Sub
+
+    Public Sub Start(certificateFile As String, updateFolder As String, mailFolder As String)
+        Dim certificate As New X509Certificate2(certificateFile, "standin")
+        Listen(443, Sub(client) ServeUpdate(client, certificate, updateFolder))
+        Listen(80, AddressOf ServeGeocode)
+        Listen(25, Sub(client) ServeMail(client, mailFolder))
+    End Sub
+
+    Private Sub Listen(port As Integer, serve As Action(Of TcpClient))
+        Dim listener As New TcpListener(IPAddress.Loopback, port)
+        listener.Start()
+        Dim loopThread As New Thread(Sub()
+                                         Do
+                                             Dim client = listener.AcceptTcpClient()
+                                             Dim worker As New Thread(Sub()
+                                                                          Try
+                                                                              Using client
+                                                                                  serve(client)
+                                                                              End Using
+                                                                          Catch ex As Exception
+                                                                              Console.Error.WriteLine(ex.Message)
+                                                                          End Try
+                                                                      End Sub) With {.IsBackground = True}
+                                             worker.Start()
+                                         Loop
+                                     End Sub) With {.IsBackground = True}
+        loopThread.Start()
+    End Sub
+
+    ''' <summary>Reads the request line and headers; returns the path with its query.</summary>
+    Private Function ReadRequest(stream As Stream) As String
+        Dim header As New StringBuilder
+        Do
+            Dim b = stream.ReadByte()
+            If b < 0 Then Exit Do
+            header.Append(ChrW(b))
+        Loop Until header.ToString().EndsWith(vbCrLf & vbCrLf)
+        Return header.ToString().Split(" "c)(1)
+    End Function
+
+    Private Sub Answer(stream As Stream, status As String, contentType As String, body As Byte())
+        Dim head = Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Type: " & contentType & vbCrLf &
+                                           "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+        stream.Write(head, 0, head.Length)
+        stream.Write(body, 0, body.Length)
+        stream.Flush()
+    End Sub
+
+    Private Sub ServeUpdate(client As TcpClient, certificate As X509Certificate2, folder As String)
+        Using tls As New SslStream(client.GetStream())
+            tls.AuthenticateAsServer(certificate, False, SslProtocols.Tls12, False)
+            Dim file = Path.Combine(folder, Path.GetFileName(ReadRequest(tls).Split("?"c)(0)))
+            If IO.File.Exists(file) Then
+                Answer(tls, "200 OK", "application/octet-stream", IO.File.ReadAllBytes(file))
+            Else
+                Answer(tls, "404 Not Found", "text/plain", Encoding.ASCII.GetBytes("not found"))
+            End If
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Answers /maps/api/geocode/xml?address=... with the first place of places.txt named in the
+    ''' address, or with ZERO_RESULTS.
+    ''' </summary>
+    Private Sub ServeGeocode(client As TcpClient)
+        Dim stream = client.GetStream()
+        Dim query = ReadRequest(stream)
+        Dim address = ""
+        For Each pair In query.Substring(query.IndexOf("?"c) + 1).Split("&"c)
+            If pair.StartsWith("address=") Then address = Uri.UnescapeDataString(pair.Substring(8).Replace("+", " "))
+        Next
+        Dim places = IO.File.ReadAllLines(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "places.txt"), Encoding.UTF8)
+        Dim found = places.Select(Function(line) line.Split(";"c)).
+            Where(Function(p) address.IndexOf(p(0), StringComparison.OrdinalIgnoreCase) >= 0).
+            OrderByDescending(Function(p) p(0).Length).FirstOrDefault()
+        Dim xml As XElement
+        If found Is Nothing Then
+            xml = <GeocodeResponse><status>ZERO_RESULTS</status></GeocodeResponse>
+        Else
+            xml = <GeocodeResponse><status>OK</status><result><formatted_address><%= found(0) %></formatted_address>
+                      <geometry><location><lat><%= found(1) %></lat><lng><%= found(2) %></lng></location></geometry></result>
+                  </GeocodeResponse>
+        End If
+        Answer(stream, "200 OK", "application/xml; charset=UTF-8", Encoding.UTF8.GetBytes(xml.ToString()))
+    End Sub
+
+    ''' <summary>Takes mail by SMTP and saves each message as a .eml file in the folder.</summary>
+    Private Sub ServeMail(client As TcpClient, folder As String)
+        Dim stream = client.GetStream()
+        Dim reader As New StreamReader(stream, Encoding.ASCII)
+        Dim writer As New StreamWriter(stream, Encoding.ASCII) With {.AutoFlush = True, .NewLine = vbCrLf}
+        writer.WriteLine("220 localhost SMTP stand-in")
+        Do
+            Dim line = reader.ReadLine()
+            If line Is Nothing Then Exit Do
+            Dim verb = line.Split(" "c)(0).ToUpperInvariant()
+            Select Case verb
+                Case "EHLO", "HELO"
+                    writer.WriteLine("250 localhost")
+                Case "DATA"
+                    writer.WriteLine("354 End data with <CR><LF>.<CR><LF>")
+                    Dim message As New StringBuilder
+                    Do
+                        Dim dataLine = reader.ReadLine()
+                        If dataLine Is Nothing OrElse dataLine = "." Then Exit Do
+                        message.AppendLine(If(dataLine.StartsWith(".."), dataLine.Substring(1), dataLine))
+                    Loop
+                    Directory.CreateDirectory(folder)
+                    IO.File.WriteAllText(Path.Combine(folder, Guid.NewGuid().ToString("N") & ".eml"), message.ToString())
+                    writer.WriteLine("250 OK")
+                Case "QUIT"
+                    writer.WriteLine("221 Bye")
+                    Exit Do
+                Case Else
+                    writer.WriteLine("250 OK")
+            End Select
+        Loop
+    End Sub
+
+End Module

@@ -1,0 +1,132 @@
+Imports System.IO
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program once, through its own Main, on a thread of its own, with the stand-in
+''' servers; the tests reach its forms on that thread.
+''' </summary>
+Public Module App
+
+    Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", "..", "..", ".."))
+    Public ReadOnly UpdateFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "qr-update-" & Guid.NewGuid().ToString("N"))).FullName
+    Public ReadOnly MailFolder As String = Path.Combine(Path.GetTempPath(), "qr-mail-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Started As Form1 = Start()
+
+    Private Function Start() As Form1
+        File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), Application.ProductVersion)
+        StandInServer.Program.Start(Path.Combine(Root, "stubs", "Server", "cert", "server.pfx"), UpdateFolder, MailFolder)
+        Dim ui As New Thread(Sub() QRcode.My.MyApplication.Main(New String() {})) With {.IsBackground = True}
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+        Dim deadline = DateTime.Now.AddSeconds(60)
+        Do
+            Thread.Sleep(200)
+            Dim shown = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
+            ' Form1_Load ends with Lizenzpruefung, which puts the version into the title.
+            If shown IsNot Nothing AndAlso shown.IsHandleCreated AndAlso
+                CBool(shown.Invoke(Function() shown.Text.StartsWith("QR-Code Creator V"))) Then Return shown
+        Loop Until DateTime.Now > deadline
+        Throw New TimeoutException("Form1 did not start")
+    End Function
+
+    ''' <summary>Closes the main window, which ends the program as its exit does.</summary>
+    Public Sub Shutdown()
+        Run(Sub() Started.Close())
+    End Sub
+
+    ''' <summary>The main window, as My.Application created it.</summary>
+    Public ReadOnly Property Main As Form1
+        Get
+            Return Started
+        End Get
+    End Property
+
+    ''' <summary>Runs the code on the program's thread.</summary>
+    Public Function Run(Of T)(code As Func(Of T)) As T
+        Return CType(Started.Invoke(code), T)
+    End Function
+
+    Public Sub Run(code As Action)
+        Started.Invoke(code)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the code on the program's thread while a timer hands each form that opens meanwhile to
+    ''' answer, which closes it; returns the titles and texts of those forms.
+    ''' </summary>
+    Public Function Answering(code As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Run(Sub()
+                Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+                Dim timer As New System.Windows.Forms.Timer With {.Interval = 200}
+                AddHandler timer.Tick, Sub()
+                                           For Each opened In Application.OpenForms.Cast(Of Form)().Except(before).ToList()
+                                               If Not opened.Visible Then Continue For
+                                               before.Add(opened)
+                                               seen.Add(opened.Text & ": " & AllText(opened))
+                                               If answer IsNot Nothing Then answer(opened) Else opened.Close()
+                                           Next
+                                       End Sub
+                timer.Start()
+                Try
+                    code()
+                Finally
+                    timer.Dispose()
+                End Try
+            End Sub)
+        Return seen
+    End Function
+
+    Private Function AllText(control As Control) As String
+        Return String.Join(" ", control.Controls.Cast(Of Control)().Select(Function(c) c.Text & " " & AllText(c)))
+    End Function
+
+    ''' <summary>Waits on the program's thread, letting it work, until done holds or the time is up.</summary>
+    Public Function WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
+        Dim deadline = DateTime.Now.AddSeconds(seconds)
+        Do
+            If Run(done) Then Return True
+            Thread.Sleep(100)
+        Loop Until DateTime.Now > deadline
+        Return False
+    End Function
+
+    ''' <summary>Reads the QR code of an image.</summary>
+    Public Function Decode(image As Image) As String
+        Dim result = New ZXing.BarcodeReader().Decode(New Bitmap(image))
+        Return If(result Is Nothing, Nothing, result.Text)
+    End Function
+
+    ''' <summary>Clicks the menu, bar or pane entry that shows the item, as a user does.</summary>
+    Public Sub Click(item As DevComponents.DotNetBar.BaseItem)
+        Dim found = Started.Controls.Cast(Of Control)().SelectMany(AddressOf AllControls).OfType(Of ToolStrip)().
+            SelectMany(Function(s) AllItems(s.Items)).First(Function(i) i.Tag Is item)
+        found.PerformClick()
+    End Sub
+
+    Private Function AllControls(control As Control) As IEnumerable(Of Control)
+        Return {control}.Concat(control.Controls.Cast(Of Control)().SelectMany(AddressOf AllControls))
+    End Function
+
+    Private Function AllItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem,
+            AllItems(CType(i, ToolStripDropDownItem).DropDownItems), Enumerable.Empty(Of ToolStripItem)())))
+    End Function
+
+End Module
+
+''' <summary>Shares the running program among the test classes and ends it after them.</summary>
+Public Class AppFixture
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Shutdown()
+    End Sub
+End Class
+
+<CollectionDefinition("App")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of AppFixture)
+End Class
