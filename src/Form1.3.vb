@@ -126,9 +126,9 @@ Partial Public Class Form1
                 lblBreitengrad.Text = oGeoCode.Latitude
                 lblLaengengrad.Text = oGeoCode.Longitude
 
-                ' "kein" means no zoom level. Any other entry is passed on unchanged as the zoom
+                ' "Kein" means no zoom level. Any other entry is passed on unchanged as the zoom
                 ' value.
-                If cmbZoomlevel.Text = "kein" Then
+                If cmbZoomlevel.Text = "Kein" Then
                     ' This is the geo URI form "geo:lat,lon", with an optional "?z=zoom" added in
                     ' the Else branch.
                     QrCodeImgControl1.Text = "geo:" & lblBreitengrad.Text & "," & lblLaengengrad.Text
@@ -147,7 +147,7 @@ Partial Public Class Form1
                 lblBreitengrad.Text = oGeoCode.Latitude
                 lblLaengengrad.Text = oGeoCode.Longitude
 
-                If cmbZoomlevel.Text = "kein" Then
+                If cmbZoomlevel.Text = "Kein" Then
                     QrCodeImgControl1.Text = "https://www.openstreetmap.org/?mlat=" & lblBreitengrad.Text & "&mlon=" & lblLaengengrad.Text
                 Else
                     ' The "#map=zoom/lat/lon" fragment centres the map view. mlat and mlon only

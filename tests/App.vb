@@ -9,14 +9,13 @@ Imports System.Threading
 ''' </summary>
 Public Module App
 
-    Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", "..", "..", ".."))
     Public ReadOnly UpdateFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "qr-update-" & Guid.NewGuid().ToString("N"))).FullName
     Public ReadOnly MailFolder As String = Path.Combine(Path.GetTempPath(), "qr-mail-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Started As Form1 = Start()
 
     Private Function Start() As Form1
         File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), Application.ProductVersion)
-        StandInServer.Program.Start(Path.Combine(Root, "stubs", "Server", "cert", "server.pfx"), UpdateFolder, MailFolder)
+        StandInServer.Program.Start("/var/lib/qr-standin/server.pfx", UpdateFolder, MailFolder)
         Dim ui As New Thread(Sub() QRcode.My.MyApplication.Main(New String() {})) With {.IsBackground = True}
         ui.SetApartmentState(ApartmentState.STA)
         ui.Start()
@@ -29,6 +28,11 @@ Public Module App
                 CBool(shown.Invoke(Function() shown.Text.StartsWith("QR-Code Creator V"))) Then Return shown
         Loop Until DateTime.Now > deadline
         Throw New TimeoutException("Form1 did not start")
+    End Function
+
+    ''' <summary>The program's settings.</summary>
+    Friend Function Settings() As Global.QRcode.My.MySettings
+        Return Global.QRcode.My.Settings
     End Function
 
     ''' <summary>Closes the main window, which ends the program as its exit does.</summary>
@@ -60,11 +64,17 @@ Public Module App
         Dim seen As New List(Of String)
         Run(Sub()
                 Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+                Dim answered As New Dictionary(Of Form, DateTime)
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 200}
                 AddHandler timer.Tick, Sub()
                                            For Each opened In Application.OpenForms.Cast(Of Form)().Except(before).ToList()
                                                If Not opened.Visible Then Continue For
-                                               before.Add(opened)
+                                               If answered.ContainsKey(opened) Then
+                                                   ' A form that its answer left open is closed, so no test waits forever.
+                                                   If DateTime.Now - answered(opened) > TimeSpan.FromSeconds(5) Then opened.Close()
+                                                   Continue For
+                                               End If
+                                               answered(opened) = DateTime.Now
                                                seen.Add(opened.Text & ": " & AllText(opened))
                                                If answer IsNot Nothing Then answer(opened) Else opened.Close()
                                            Next
@@ -93,6 +103,22 @@ Public Module App
         Return False
     End Function
 
+    ''' <summary>Clicks the button of a dialog whose text, without its access key, is text.</summary>
+    Public Sub Press(dialog As Control, text As String)
+        AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+    End Sub
+
+    ''' <summary>Answers a file dialog with the file name and its Open or Save button.</summary>
+    Public Sub ChooseFile(dialog As Form, fileName As String)
+        AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+        Press(dialog, If(AllControls(dialog).OfType(Of Button)().Any(Function(b) b.Text = "Open"), "Open", "Save"))
+    End Sub
+
+    ''' <summary>The texts of the toasts that Form1 shows now.</summary>
+    Public Function Toasts() As List(Of String)
+        Return Run(Function() Started.Controls.OfType(Of Label)().Select(Function(l) l.Text).ToList())
+    End Function
+
     ''' <summary>Reads the QR code of an image.</summary>
     Public Function Decode(image As Image) As String
         Dim result = New ZXing.BarcodeReader().Decode(New Bitmap(image))
@@ -106,7 +132,7 @@ Public Module App
         found.PerformClick()
     End Sub
 
-    Private Function AllControls(control As Control) As IEnumerable(Of Control)
+    Public Function AllControls(control As Control) As IEnumerable(Of Control)
         Return {control}.Concat(control.Controls.Cast(Of Control)().SelectMany(AddressOf AllControls))
     End Function
 

@@ -244,7 +244,8 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Protected Overrides Sub OnClick(e As EventArgs)
-            If AutoCheckOnClick Then Checked = Not Checked
+            ' An item of an option group stays checked when clicked again.
+            If AutoCheckOnClick Then Checked = OptionGroup <> "" OrElse Not Checked
             MyBase.OnClick(e)
         End Sub
 

@@ -1,11 +1,11 @@
 #!/bin/sh
 # Points the program's outside host names at this machine and makes a certificate for the update
-# server that Mono trusts. Needs root; run once before the stand-in servers start.
+# server that Mono trusts, in /var/lib/qr-standin, shared by every checkout on this machine.
+# Needs root; run before the stand-in servers start.
 set -e
-here=$(cd "$(dirname "$0")" && pwd)
 grep -q "updates.example" /etc/hosts || echo "127.0.0.1 updates.example maps.google.com mail.mailservice.example" >> /etc/hosts
-cert="$here/cert"
-if [ ! -f "$cert/server.pfx" ]; then
+cert=/var/lib/qr-standin
+if [ ! -f "$cert/server.pfx" ] || [ ! -f /usr/local/share/ca-certificates/qr-standin-ca.crt ]; then
   mkdir -p "$cert"
   openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=QR stand-in CA" \
     -keyout "$cert/ca.key" -out "$cert/ca.crt" 2>/dev/null
