@@ -43,6 +43,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub PasteButtonTakesTheClipboardTextOrShowsARedToast()
         Run(Sub()
+                Click(Main.ButtonItem12)
                 Clipboard.SetText("aus der Zwischenablage")
                 AllControls(Main.TextBoxX1).OfType(Of Button)().Single().PerformClick()
                 Assert.Equal("aus der Zwischenablage", Main.TextBoxX1.Text)

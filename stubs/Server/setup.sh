@@ -1,6 +1,6 @@
 #!/bin/sh
-# Points the program's outside host names at this machine and makes a certificate for the update
-# server that Mono trusts, in /var/lib/qr-standin, shared by every checkout on this machine.
+# Points the program's outside host names at this machine, makes a certificate for the update
+# server that Mono trusts (in /var/lib/qr-standin, shared by every checkout) and sets up the printer.
 # Needs root; run before the stand-in servers start.
 set -e
 grep -q "updates.example" /etc/hosts || echo "127.0.0.1 updates.example maps.google.com mail.mailservice.example" >> /etc/hosts
@@ -19,3 +19,6 @@ if [ ! -f "$cert/server.pfx" ] || [ ! -f /usr/local/share/ca-certificates/qr-sta
   update-ca-certificates >/dev/null 2>&1
   cert-sync --quiet /etc/ssl/certs/ca-certificates.crt >/dev/null 2>&1 || true
 fi
+# The printer: CUPS with the cups-pdf queue, the default destination.
+pgrep -x cupsd >/dev/null || cupsd
+lpstat -v PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E && lpadmin -d PDF; } 2>/dev/null
