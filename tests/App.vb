@@ -62,6 +62,7 @@ Public Module App
     ''' </summary>
     Public Function Answering(code As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
+        Dim failures As New List(Of Exception)
         Run(Sub()
                 Dim before = Application.OpenForms.Cast(Of Form)().ToList()
                 Dim answered As New Dictionary(Of Form, DateTime)
@@ -76,7 +77,15 @@ Public Module App
                                                End If
                                                answered(opened) = DateTime.Now
                                                seen.Add(opened.Text & ": " & AllText(opened))
-                                               If answer IsNot Nothing Then answer(opened) Else opened.Close()
+                                               ' Answered after the tick, so the timer also serves the forms the answer opens.
+                                               Started.BeginInvoke(Sub()
+                                                                       Try
+                                                                           If answer IsNot Nothing Then answer(opened) Else opened.Close()
+                                                                       Catch ex As Exception
+                                                                           failures.Add(ex)
+                                                                           opened.Close()
+                                                                       End Try
+                                                                   End Sub)
                                            Next
                                        End Sub
                 timer.Start()
@@ -86,6 +95,7 @@ Public Module App
                     timer.Dispose()
                 End Try
             End Sub)
+        If failures.Any() Then Throw New Exception("An answer failed: " & failures(0).Message, failures(0))
         Return seen
     End Function
 
@@ -127,10 +137,14 @@ Public Module App
 
     ''' <summary>Clicks the menu, bar or pane entry that shows the item, as a user does.</summary>
     Public Sub Click(item As DevComponents.DotNetBar.BaseItem)
-        Dim found = Started.Controls.Cast(Of Control)().SelectMany(AddressOf AllControls).OfType(Of ToolStrip)().
-            SelectMany(Function(s) AllItems(s.Items)).First(Function(i) i.Tag Is item)
-        found.PerformClick()
+        ToolItemOf(item).PerformClick()
     End Sub
+
+    ''' <summary>The menu, bar or pane entry that shows the item.</summary>
+    Public Function ToolItemOf(item As DevComponents.DotNetBar.BaseItem) As ToolStripItem
+        Return Started.Controls.Cast(Of Control)().SelectMany(AddressOf AllControls).OfType(Of ToolStrip)().
+            SelectMany(Function(s) AllItems(s.Items)).First(Function(i) i.Tag Is item)
+    End Function
 
     Public Function AllControls(control As Control) As IEnumerable(Of Control)
         Return {control}.Concat(control.Controls.Cast(Of Control)().SelectMany(AddressOf AllControls))
