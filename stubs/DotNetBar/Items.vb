@@ -77,6 +77,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As String)
                 ToolItem.ToolTipText = value
+                ShowText()
             End Set
         End Property
         Public ReadOnly Property SubItems As New SubItemsCollection
@@ -87,9 +88,13 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As String)
                 _text = value
-                ToolItem.Text = Plain(value)
+                ShowText()
             End Set
         End Property
+
+        Friend Overridable Sub ShowText()
+            ToolItem.Text = Plain(_text)
+        End Sub
 
         Public Property Visible As Boolean
             Get
@@ -169,16 +174,6 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Public Overrides Property Text As String
-            Get
-                Return MyBase.Text
-            End Get
-            Set(value As String)
-                MyBase.Text = value
-                ShowMark()
-            End Set
-        End Property
-
         ''' <summary>A checked item of an option group unchecks the other items of that group.</summary>
         Public Property Checked As Boolean
             Get
@@ -223,12 +218,14 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As String)
                 _mark = If(value, "")
-                ShowMark()
+                ShowText()
             End Set
         End Property
 
-        Private Sub ShowMark()
-            ToolItem.Text = Plain(MyBase.Text) & If(_mark = "", "", " (" & _mark & ")")
+        ''' <summary>A symbol-only item shows its tooltip in place of the symbol; a mark follows in brackets.</summary>
+        Friend Overrides Sub ShowText()
+            Dim shown = If(Not String.IsNullOrEmpty(Symbol) AndAlso ButtonStyle = eButtonStyle.Default AndAlso Not String.IsNullOrEmpty(Tooltip), Tooltip, Plain(Text))
+            ToolItem.Text = shown & If(_mark = "", "", " (" & _mark & ")")
         End Sub
 
         Friend Overrides Sub FillSubItems()
@@ -337,6 +334,7 @@ Namespace DevComponents.DotNetBar
         Public Property BarType As eBarType
         Public Property FadeEffect As Boolean
         Public Property IsMaximized As Boolean
+        ''' <summary>A menu bar keeps its items in one row; a tool bar wraps them into more rows.</summary>
         Public Property MenuBar As Boolean
         Public Property Style As eDotNetBarStyle
 
@@ -353,6 +351,7 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If Not MenuBar Then LayoutStyle = ToolStripLayoutStyle.Flow
             Items.Fill(MyBase.Items)
         End Sub
     End Class

@@ -172,6 +172,21 @@ Namespace DevComponents.DotNetBar
         Public Property HotGripLightColor As Color
         Public Property HotGripLightColorSchemePart As eColorSchemePart
         Public Property Style As eSplitterStyle
+
+        Private _collapsed As Control
+
+        ''' <summary>A double click collapses the control that the splitter sizes, or expands it again.</summary>
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            If _collapsed IsNot Nothing Then
+                _collapsed.Visible = True
+                _collapsed = Nothing
+            Else
+                _collapsed = Parent.Controls.Cast(Of Control)().FirstOrDefault(Function(c) c IsNot Me AndAlso c.Visible AndAlso
+                    c.Dock = Dock AndAlso If(Dock = DockStyle.Left, c.Right = Left, c.Left = Right))
+                If _collapsed IsNot Nothing Then _collapsed.Visible = False
+            End If
+        End Sub
     End Class
 
     Public Class SuperTabItem
