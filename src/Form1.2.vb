@@ -23,7 +23,6 @@ Partial Public Class Form1
         Dim ev As New Point(e.MarginBounds.Left, e.MarginBounds.Top)
         Dim newimage As New Rectangle(ev.X, ev.Y, theImage.Width, theImage.Height)
         page.DrawImage(theImage, newimage)
-        page.Dispose()
     End Sub
 
     Private Sub ButtonItem14_Click(sender As Object, e As EventArgs) Handles ButtonItem14.Click

@@ -11,9 +11,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Strings, unchecked for format or range; a default Geocode holds Nothing in both fields.
     ''' </summary>
-    Public Structure Geocode
+    Public Class Geocode
         Public Longitude As String
         Public Latitude As String
-    End Structure
+    End Class
 
 End Class

@@ -14,20 +14,29 @@ Public Module App
     Private ReadOnly Started As Form1 = Start()
 
     Private Function Start() As Form1
-        File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), Application.ProductVersion)
         StandInServer.Program.Start("/var/lib/qr-standin/server.pfx", UpdateFolder, MailFolder)
-        Dim ui As New Thread(Sub() QRcode.My.MyApplication.Main(New String() {})) With {.IsBackground = True}
+        Dim shown As Form1 = Nothing
+        Dim started As New ManualResetEvent(False)
+        ' The thread uses no member of this module, whose initialisation waits for it.
+        Dim versionFile = Path.Combine(UpdateFolder, "xojo_qr.txt")
+        ' Everything of Windows Forms happens on the program's thread, which also finds Form1 once
+        ' Form1_Load has ended with Lizenzpruefung, which puts the version into the title.
+        Dim ui As New Thread(Sub()
+                                 File.WriteAllText(versionFile, Application.ProductVersion)
+                                 Dim watch As New System.Windows.Forms.Timer With {.Interval = 200}
+                                 AddHandler watch.Tick, Sub()
+                                                            shown = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.Text.StartsWith("QR-Code Creator V"))
+                                                            If shown Is Nothing Then Return
+                                                            watch.Dispose()
+                                                            started.Set()
+                                                        End Sub
+                                 watch.Start()
+                                 QRcode.My.MyApplication.Main(New String() {})
+                             End Sub) With {.IsBackground = True}
         ui.SetApartmentState(ApartmentState.STA)
         ui.Start()
-        Dim deadline = DateTime.Now.AddSeconds(60)
-        Do
-            Thread.Sleep(200)
-            Dim shown = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
-            ' Form1_Load ends with Lizenzpruefung, which puts the version into the title.
-            If shown IsNot Nothing AndAlso shown.IsHandleCreated AndAlso
-                CBool(shown.Invoke(Function() shown.Text.StartsWith("QR-Code Creator V"))) Then Return shown
-        Loop Until DateTime.Now > deadline
-        Throw New TimeoutException("Form1 did not start")
+        If Not started.WaitOne(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("Form1 did not start")
+        Return shown
     End Function
 
     ''' <summary>The program's settings.</summary>
@@ -37,7 +46,14 @@ Public Module App
 
     ''' <summary>Closes the main window, which ends the program as its exit does.</summary>
     Public Sub Shutdown()
-        Run(Sub() Started.Close())
+        ' The dialogs the tests opened are disposed here, on the program's thread; left to the
+        ' finalizer, Mono would lay out their owner from that thread.
+        Run(Sub()
+                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Started).ToList()
+                    dialog.Dispose()
+                Next
+                Started.Close()
+            End Sub)
     End Sub
 
     ''' <summary>The main window, as My.Application created it.</summary>
@@ -93,6 +109,11 @@ Public Module App
                     code()
                 Finally
                     timer.Dispose()
+                    ' Disposed here, on the program's thread: Mono's finalizer would dispose them from
+                    ' its own thread, which Windows Forms and GDI+ do not bear.
+                    For Each dialog In answered.Keys
+                        dialog.Dispose()
+                    Next
                 End Try
             End Sub)
         If failures.Any() Then Throw New Exception("An answer failed: " & failures(0).Message, failures(0))
@@ -131,8 +152,10 @@ Public Module App
 
     ''' <summary>Reads the QR code of an image.</summary>
     Public Function Decode(image As Image) As String
-        Dim result = New ZXing.BarcodeReader().Decode(New Bitmap(image))
-        Return If(result Is Nothing, Nothing, result.Text)
+        Using copy As New Bitmap(image)
+            Dim result = New ZXing.BarcodeReader().Decode(copy)
+            Return If(result Is Nothing, Nothing, result.Text)
+        End Using
     End Function
 
     ''' <summary>Clicks the menu, bar or pane entry that shows the item, as a user does.</summary>

@@ -121,10 +121,12 @@ Public Class ContentTests
                                     Main.txtGeoAdresse.Text = "Atlantis"
                                     Main.ButtonX9.PerformClick()
                                     Assert.False(Main.ButtonX10.Enabled)
+                                    Main.txtGeoAdresse.Text = ""
+                                    Main.ButtonX9.PerformClick()
                                     Main.chkGoogle.Checked = True
                                 End Sub)
-        ' Mono draws the text of a message box itself, so only the box itself can be seen.
-        Assert.Single(refused)
+        ' Mono draws the text of a message box itself, so only the boxes themselves can be seen.
+        Assert.Equal(2, refused.Count)
     End Sub
 
     <Fact>

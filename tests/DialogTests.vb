@@ -19,6 +19,13 @@ Public Class DialogTests
                 Assert.Equal("Inhaber: Max Muster" & vbNewLine & "IBAN: DE89 3704 0044 0532 0130 00" & vbNewLine & "BIC: COBADEFFXXX" & vbNewLine &
                              "Verwendungszweck: M" & vbNewLine & "Betrag: 50 EUR", Decode(Main.QrCodeImgControl1.Image))
                 Assert.True(bank.IsDisposed)
+                Click(Main.ButtonItem47)
+                bank = Application.OpenForms.OfType(Of frmIBAN)().Single()
+                bank.TextBoxX1.Text = "Max Muster"
+                bank.txtVerwendungszweck.Text = "M"
+                bank.txtBetrag.Text = "5"
+                Press(bank, "QR-Code generieren")
+                Assert.EndsWith("BIC:", Decode(Main.QrCodeImgControl1.Image).TrimEnd())
             End Sub)
     End Sub
 
@@ -96,6 +103,20 @@ Public Class DialogTests
         File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), Application.ProductVersion)
         Dim none = Answering(Sub() Click(Main.ButtonItem17))
         Assert.Contains("die neueste Version", none.Single())
+    End Sub
+
+    <Fact>
+    Public Sub StartWithANewerVersionOnTheServerOpensTheUpdateForm()
+        File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), "99.0")
+        Run(Sub()
+                Dim nextStart As New Form1()
+                nextStart.Show()
+                Dim update = Application.OpenForms.OfType(Of frmAutoUpdate)().Single()
+                Assert.Contains(">99.0<", update.lblOnline.Text)
+                update.Close()
+                nextStart.Close()
+            End Sub)
+        File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), Application.ProductVersion)
     End Sub
 
     <Fact>

@@ -111,7 +111,7 @@ Public Class MainWindowTests
                       Click(Main.ButtonItem9)
                       Main.ButtonX3.PerformClick()
                   End Sub, Sub(dialog) ChooseFile(dialog, file))
-        Assert.Equal("Gespeichert", Decode(Image.FromFile(file)))
+        Assert.Equal("Gespeichert", Run(Function() Decode(Image.FromFile(file))))
         Run(Sub() Click(Main.ButtonItem48))
         Assert.False(Run(Function() Settings.PfadOeffnen))
     End Sub
@@ -197,6 +197,8 @@ Public Class MainWindowTests
                 Main.NavigationPane2.LoadLayout(file)
                 Assert.True(Main.NavigationPanePanel7.Visible)
                 Assert.True(Main.ButtonItem22.Checked)
+                Main.NavigationPane2.LoadLayout(Path.Combine(Path.GetTempPath(), "qr-no-layout.xml"))
+                Assert.True(Main.NavigationPanePanel7.Visible)
                 Click(Main.ButtonItem12)
             End Sub)
     End Sub

@@ -38,6 +38,7 @@ Namespace Gma.QrCodeNet.Encoding.Windows.Forms
         Private _quietZone As Render.QuietZoneModules = Render.QuietZoneModules.Two
         Private _dark As Brush = Brushes.Black
         Private _light As Brush = Brushes.White
+        Private _drawn As Image
 
         Public Overrides Property Text As String
             Get
@@ -119,7 +120,11 @@ Namespace Gma.QrCodeNet.Encoding.Windows.Forms
                     Next
                 Next
             End Using
+            ' Only the images drawn here are disposed; one set from outside stays its owner's.
+            Dim old = If(Image Is _drawn, _drawn, Nothing)
+            _drawn = bmp
             Image = bmp
+            If old IsNot Nothing Then old.Dispose()
         End Sub
 
     End Class
