@@ -160,6 +160,7 @@ Public Class DialogTests
         Dim shareware = Answering(Sub() Main.SwitchButton1.Value = True)
         Assert.False(Run(Function() Main.SwitchButton1.Value))
         Assert.False(Run(Function() Main.PictureBox1.Visible))
+        Assert.False(Run(Function() CType(ToolItemOf(Main.ButtonItem31), ToolStripMenuItem).HasDropDownItems))
         Assert.NotEmpty(shareware)
         Assert.All(shareware, Sub(f) Assert.StartsWith("Logo-Modul", f))
         Assert.StartsWith("Logo-Modul", Answering(Sub() Click(Main.ButtonItem24)).Single())
