@@ -132,7 +132,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub RatingOpensTheStarsFormWhichMailsTheRating()
+    Public Sub RatingOpensTheStarsFormWhichMailsTheRatingOrShowsTheFailure()
         Dim boxes As New List(Of String)
         Answering(Sub()
                       CType(ToolItemOf(Main.RatingItem1), ToolStripMenuItem).DropDownItems(3).PerformClick()
@@ -146,11 +146,15 @@ Public Class DialogTests
                       Dim rating = CType(dialog, frmStars)
                       Assert.StartsWith("Hey, 4 Sterne.", rating.LabelX1.Text)
                       rating.txtMitteilung.Text = "Gefällt mir"
+                      ' A file in place of its folder keeps the mail server from taking the mail.
+                      File.WriteAllText(MailFolder, "")
+                      Press(rating, "Senden")
+                      File.Delete(MailFolder)
                       Press(rating, "Senden")
                       rating.Close()
                   End Sub)
         Assert.Equal(4, Run(Function() Settings().Sterne))
-        Assert.Contains("Bewertung übermittelt", boxes)
+        Assert.Equal({"Bewerten Sie QR-Code Creator", "Fehler", "Bewertung übermittelt"}, boxes.ToArray())
         Dim mail = File.ReadAllText(Directory.GetFiles(MailFolder).Single())
         Assert.Contains("Subject: Bewertung von QR-Code Creator V", mail)
     End Sub
