@@ -9,7 +9,7 @@ Imports Gma.QrCodeNet.Encoding.Windows.Render
 Partial Public Class Form1
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Dim GeocodeXMLAddress As String = "http://maps.google.com/maps/api/geocode/xml?address="
+    Dim GeocodeXMLAddress As String = My.Settings.GeocodeServer
     Dim gcadrAdd As String = "&sensor=true"
     Public QR_Attribute As String = ""
 

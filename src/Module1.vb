@@ -31,7 +31,7 @@ Module Module1
         Net.ServicePointManager.Expect100Continue = True
         Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
         If My.Computer.Network.IsAvailable Then
-            My.Computer.Network.DownloadFile("https://updates.example/xojo_qr.txt", Application.CommonAppDataPath & "qrcode_creator.ini")
+            My.Computer.Network.DownloadFile(My.Settings.UpdateServer & "xojo_qr.txt", Application.CommonAppDataPath & "qrcode_creator.ini")
             Dim inhalt As String = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "qrcode_creator.ini")
             If IstNeuer(inhalt, Application.ProductVersion) Then
                 frmAutoUpdate.lblOnline.Text = "<b><font size=""+10""><font color=""#B02B2C"">" & inhalt & "</font></font></b>"
@@ -54,7 +54,7 @@ Module Module1
         Net.ServicePointManager.Expect100Continue = True
         Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
         If My.Computer.Network.IsAvailable Then
-            My.Computer.Network.DownloadFile("https://updates.example/xojo_qr.txt", Application.CommonAppDataPath & "qrcode_creator.ini")
+            My.Computer.Network.DownloadFile(My.Settings.UpdateServer & "xojo_qr.txt", Application.CommonAppDataPath & "qrcode_creator.ini")
             Dim inhalt As String = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "qrcode_creator.ini")
             If IstNeuer(inhalt, Application.ProductVersion) Then
                 frmAutoUpdate.lblOnline.Text = "<b><font size=""+10""><font color=""#B02B2C"">" & inhalt & "</font></font></b>"

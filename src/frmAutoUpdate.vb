@@ -3,7 +3,7 @@ Imports System.ComponentModel
 Imports DevComponents.DotNetBar
 Public Class frmAutoUpdate
 
-    Public DownloadPfad2 As String = "https://updates.example/qrcc.exe"
+    Public DownloadPfad2 As String = My.Settings.UpdateServer & "qrcc.exe"
     Public DownloadDateiZeichen As Integer
     Public LocalFile As String
 

@@ -32,7 +32,7 @@ Public Class frmStars
             mail.IsBodyHtml = True
             mail.Body = MailText
 
-            Dim SmtpMail As New System.Net.Mail.SmtpClient("mail.mailservice.example")
+            Dim SmtpMail As New System.Net.Mail.SmtpClient(My.Settings.MailServer)
             SmtpMail.Port = 25
             SmtpMail.EnableSsl = False
 

@@ -5,24 +5,21 @@ Imports System.Threading
 
 ''' <summary>
 ''' Starts the program once, through its own Main, on a thread of its own, with the stand-in
-''' servers; the tests reach its forms on that thread.
+''' servers that tests/run starts as the start command does; the tests reach its forms on that thread.
 ''' </summary>
 Public Module App
 
-    Public ReadOnly UpdateFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "qr-update-" & Guid.NewGuid().ToString("N"))).FullName
-    Public ReadOnly MailFolder As String = Path.Combine(Path.GetTempPath(), "qr-mail-" & Guid.NewGuid().ToString("N"))
+    ''' <summary>The folders of the update server's files and of the mails it takes, from tests/run.</summary>
+    Public ReadOnly UpdateFolder As String = Environment.GetEnvironmentVariable("QR_UPDATE_DIR")
+    Public ReadOnly MailFolder As String = Environment.GetEnvironmentVariable("QR_MAIL_DIR")
     Private ReadOnly Started As Form1 = Start()
 
     Private Function Start() As Form1
-        StandInServer.Program.Start("/var/lib/qr-standin/server.pfx", UpdateFolder, MailFolder)
         Dim shown As Form1 = Nothing
         Dim started As New ManualResetEvent(False)
-        ' The thread uses no member of this module, whose initialisation waits for it.
-        Dim versionFile = Path.Combine(UpdateFolder, "xojo_qr.txt")
         ' Everything of Windows Forms happens on the program's thread, which also finds Form1 once
         ' Form1_Load has ended with Lizenzpruefung, which puts the version into the title.
         Dim ui As New Thread(Sub()
-                                 File.WriteAllText(versionFile, Application.ProductVersion)
                                  Dim watch As New System.Windows.Forms.Timer With {.Interval = 200}
                                  AddHandler watch.Tick, Sub()
                                                             shown = Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.Text.StartsWith("QR-Code Creator V"))

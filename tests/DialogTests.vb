@@ -88,7 +88,6 @@ Public Class DialogTests
     <Fact>
     Public Sub UpdateCheckOpensTheUpdateFormWhichDownloadsOrSaysThereIsNone()
         File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), "99.0")
-        File.WriteAllBytes(Path.Combine(UpdateFolder, "qrcc.exe"), New Byte(200000) {})
         Run(Sub() Click(Main.ButtonItem17))
         Dim update = Run(Function() Application.OpenForms.OfType(Of frmAutoUpdate)().Single())
         Run(Sub()
@@ -98,7 +97,7 @@ Public Class DialogTests
                 update.Button1.PerformClick()
             End Sub)
         Assert.True(WaitFor(Function() update.ButtonX1.Visible))
-        Assert.Equal(200001, New FileInfo(Path.Combine(update.LocalFile, "qrcode_creator_update.exe")).Length)
+        Assert.Equal(File.ReadAllBytes(Path.Combine(UpdateFolder, "qrcc.exe")), File.ReadAllBytes(Path.Combine(update.LocalFile, "qrcode_creator_update.exe")))
         Run(Sub() update.Close())
         File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), Application.ProductVersion)
         Dim none = Answering(Sub() Click(Main.ButtonItem17))

@@ -80,11 +80,15 @@ Public Class MainWindowTests
                 Dim wideZone = New Bitmap(Main.QrCodeImgControl1.Image)
                 Assert.Equal(Color.Black.ToArgb(), noZone.GetPixel(10, 10).ToArgb())
                 Assert.Equal(Color.White.ToArgb(), wideZone.GetPixel(2, 2).ToArgb())
-                Main.ComboBoxEx3.SelectedIndex = 0
-                Assert.Equal(New Size(128, 128), Main.QrCodeImgControl1.Size)
-                Assert.Equal(40, Main.IntegerInput1.Value)
-                Assert.Equal(CInt((Main.Width / 2) - 64), Main.QrCodeImgControl1.Left)
-                Main.ComboBoxEx3.SelectedIndex = 5
+                ' The size table: side of the code and the logo size that IntegerInput1 follows with.
+                Dim sides = {128, 256, 512, 1024, 2048, 350}
+                Dim logos = {40, 60, 100, 200, 400, 80}
+                For index = 0 To 5
+                    Main.ComboBoxEx3.SelectedIndex = index
+                    Assert.Equal(New Size(sides(index), sides(index)), Main.QrCodeImgControl1.Size)
+                    Assert.Equal(logos(index), Main.IntegerInput1.Value)
+                    Assert.Equal(CInt((Main.Width / 2) - (sides(index) / 2)), Main.QrCodeImgControl1.Left)
+                Next
                 Main.ColorCombControl2.SelectedColor = Color.Blue
                 Main.ColorCombControl1.SelectedColor = Color.Yellow
                 Dim coloured = New Bitmap(Main.QrCodeImgControl1.Image)

@@ -365,6 +365,33 @@ Namespace My
                 Me("AutoUpdateCheck") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/")>  _
+        Public ReadOnly Property UpdateServer() As String
+            Get
+                Return CType(Me("UpdateServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://maps.google.com/maps/api/geocode/xml?address=")>  _
+        Public ReadOnly Property GeocodeServer() As String
+            Get
+                Return CType(Me("GeocodeServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("mail.mailservice.example")>  _
+        Public ReadOnly Property MailServer() As String
+            Get
+                Return CType(Me("MailServer"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

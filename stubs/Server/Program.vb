@@ -1,30 +1,21 @@
 ' Stand-in for the outside servers that the program calls, all on this machine (127.0.0.1):
-' the update server (HTTPS, port 443, files of the folder www), the geocoder (HTTP, port 80,
-' the places of places.txt) and the mail server (SMTP, port 25, each mail saved as a file).
-' The host names of the program point here through /etc/hosts (see setup.sh).
+' the update server and the geocoder (HTTP, port 80: the files of the folder www, and the places of
+' places.txt) and the mail server (SMTP, port 25, each mail saved as a file). The program's settings
+' UpdateServer, GeocodeServer and MailServer point here (see setup.sh).
 Imports System.IO
 Imports System.Net
-Imports System.Net.Security
 Imports System.Net.Sockets
-Imports System.Security.Authentication
-Imports System.Security.Cryptography.X509Certificates
 Imports System.Text
 Imports System.Threading
 
 Public Module Program
 
-    ''' <summary>Arguments: the certificate (.pfx) for HTTPS, the folder of the update files, the mail folder.</summary>
+    ''' <summary>Arguments: the folder of the update files, the mail folder.</summary>
     Sub Main(args As String())
-        Start(args(0), args(1), args(2))
-        Console.WriteLine("Stand-in servers are running on 127.0.0.1 (ports 80, 443, 25).")
+        Listen(80, Sub(client) ServeHttp(client, args(0)))
+        Listen(25, Sub(client) ServeMail(client, args(1)))
+        Console.WriteLine("Stand-in servers are running on 127.0.0.1 (ports 80, 25).")
         Thread.Sleep(Timeout.Infinite)
-    End Sub
-
-    Public Sub Start(certificateFile As String, updateFolder As String, mailFolder As String)
-        Dim certificate As New X509Certificate2(certificateFile, "standin")
-        Listen(443, Sub(client) ServeUpdate(client, certificate, updateFolder))
-        Listen(80, AddressOf ServeGeocode)
-        Listen(25, Sub(client) ServeMail(client, mailFolder))
     End Sub
 
     Private Sub Listen(port As Integer, serve As Action(Of TcpClient))
@@ -67,25 +58,26 @@ Public Module Program
         stream.Flush()
     End Sub
 
-    Private Sub ServeUpdate(client As TcpClient, certificate As X509Certificate2, folder As String)
-        Using tls As New SslStream(client.GetStream())
-            tls.AuthenticateAsServer(certificate, False, SslProtocols.Tls12, False)
-            Dim file = Path.Combine(folder, Path.GetFileName(ReadRequest(tls).Split("?"c)(0)))
-            If IO.File.Exists(file) Then
-                Answer(tls, "200 OK", "application/octet-stream", IO.File.ReadAllBytes(file))
-            Else
-                Answer(tls, "404 Not Found", "text/plain", Encoding.ASCII.GetBytes("not found"))
-            End If
-        End Using
+    ''' <summary>Answers /maps/api/geocode/xml?address=... by the geocoder, any other path by the file of the folder.</summary>
+    Private Sub ServeHttp(client As TcpClient, folder As String)
+        Dim stream = client.GetStream()
+        Dim request = ReadRequest(stream)
+        If request.StartsWith("/maps/api/geocode/xml?") Then
+            Answer(stream, "200 OK", "application/xml; charset=UTF-8", Encoding.UTF8.GetBytes(Geocode(request).ToString()))
+            Return
+        End If
+        Dim file = Path.Combine(folder, Path.GetFileName(request.Split("?"c)(0)))
+        If IO.File.Exists(file) Then
+            Answer(stream, "200 OK", "application/octet-stream", IO.File.ReadAllBytes(file))
+        Else
+            Answer(stream, "404 Not Found", "text/plain", Encoding.ASCII.GetBytes("not found"))
+        End If
     End Sub
 
     ''' <summary>
-    ''' Answers /maps/api/geocode/xml?address=... with the first place of places.txt named in the
-    ''' address, or with ZERO_RESULTS.
+    ''' The geocoder's answer: the first place of places.txt named in the address, or ZERO_RESULTS.
     ''' </summary>
-    Private Sub ServeGeocode(client As TcpClient)
-        Dim stream = client.GetStream()
-        Dim query = ReadRequest(stream)
+    Private Function Geocode(query As String) As XElement
         Dim address = ""
         For Each pair In query.Substring(query.IndexOf("?"c) + 1).Split("&"c)
             If pair.StartsWith("address=") Then address = Uri.UnescapeDataString(pair.Substring(8).Replace("+", " "))
@@ -94,16 +86,11 @@ Public Module Program
         Dim found = places.Select(Function(line) line.Split(";"c)).
             Where(Function(p) address.IndexOf(p(0), StringComparison.OrdinalIgnoreCase) >= 0).
             OrderByDescending(Function(p) p(0).Length).FirstOrDefault()
-        Dim xml As XElement
-        If found Is Nothing Then
-            xml = <GeocodeResponse><status>ZERO_RESULTS</status></GeocodeResponse>
-        Else
-            xml = <GeocodeResponse><status>OK</status><result><formatted_address><%= found(0) %></formatted_address>
-                      <geometry><location><lat><%= found(1) %></lat><lng><%= found(2) %></lng></location></geometry></result>
-                  </GeocodeResponse>
-        End If
-        Answer(stream, "200 OK", "application/xml; charset=UTF-8", Encoding.UTF8.GetBytes(xml.ToString()))
-    End Sub
+        If found Is Nothing Then Return <GeocodeResponse><status>ZERO_RESULTS</status></GeocodeResponse>
+        Return <GeocodeResponse><status>OK</status><result><formatted_address><%= found(0) %></formatted_address>
+                   <geometry><location><lat><%= found(1) %></lat><lng><%= found(2) %></lng></location></geometry></result>
+               </GeocodeResponse>
+    End Function
 
     ''' <summary>Takes mail by SMTP and saves each message as a .eml file in the folder.</summary>
     Private Sub ServeMail(client As TcpClient, folder As String)
