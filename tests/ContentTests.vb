@@ -51,6 +51,8 @@ Public Class ContentTests
                 Click(Main.ButtonItem18)
                 FillContact()
                 Main.CheckBoxX1.Checked = True
+                ' Read back from the user's settings file, as the next start reads them.
+                Settings().Reload()
                 Assert.Equal("Muster, Max", Settings().txName)
                 Dim nextStart As New Form1()
                 nextStart.Show()
