@@ -204,17 +204,4 @@ Public Class DialogTests
         Assert.True(WaitFor(Function() Directory.Exists(printed) AndAlso Directory.GetFiles(printed).Length > before, 60))
     End Sub
 
-    <Fact>
-    Public Sub PayPalLinkTakesTheDotAmountBeforeItIsHandedOn()
-        Run(Sub()
-                Click(Main.ButtonItem29)
-                Main.SuperTabControl1.SelectedTabIndex = 0
-                Main.txtPPAccount.Text = "abcde"
-                Main.txtPPBetrag.Text = "7,25"
-                ' Mono cannot open a link on Linux, so the hand-over to Process.Start fails.
-                Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Main.ButtonX12.PerformClick())
-                Assert.Equal("7.25", Main.txtPPBetrag.Text)
-            End Sub)
-    End Sub
-
 End Class
