@@ -190,7 +190,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub PrintSendsTheCodeToThePrinterAndPreviewAndPageSetupOpen()
-        Dim printed = Path.Combine(Environment.GetEnvironmentVariable("QR_PDF_DIR"), "")
+        Dim printed = Environment.GetEnvironmentVariable("QR_PDF_DIR")
         Dim before = If(Directory.Exists(printed), Directory.GetFiles(printed).Length, 0)
         Dim opened = Answering(Sub()
                                    Click(Main.ButtonItem54)
