@@ -34,8 +34,11 @@ Partial Public Class Form1
         ppd.PrintPreviewControl.Zoom = 0.5
         ppd.Width = 500
         ppd.Height = 650
+        ' The preview puts its own print controller into the document; the printer's comes back after it.
+        Dim controller = PrintDocument1.PrintController
         ppd.Document = PrintDocument1
         ppd.ShowDialog()
+        PrintDocument1.PrintController = controller
     End Sub
 
     Private Sub ButtonItem16_Click(sender As Object, e As EventArgs) Handles ButtonItem16.Click

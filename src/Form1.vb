@@ -149,6 +149,7 @@ Partial Public Class Form1
         If My.Settings.Fensterstatus = True Then
             Me.WindowState = FormWindowState.Maximized
         Else
+            Me.StartPosition = FormStartPosition.Manual
             Me.Location = My.Settings.FormPosition
             Me.Height = My.Settings.FormHeight
             Me.Width = My.Settings.FormWidth
@@ -321,9 +322,9 @@ Partial Public Class Form1
                                                                                 MessageBoxButtons.YesNo, _
                                                                                 MessageBoxIcon.Question)
         If result = DialogResult.Yes Then
-            ' Application.Exit raises FormClosed, so layout and settings are still saved when
-            ' leaving through this button.
-            Application.Exit()
+            ' Closing the main form ends the program and raises FormClosed, so layout and settings
+            ' are still saved when leaving through this button.
+            Me.Close()
         Else
             Exit Sub
         End If

@@ -1,7 +1,8 @@
 Public Class frmVCard
 
     ''' <summary>
-    ''' Stores the four extra fields, which Form1.ButtonX4 reads from My.Settings.
+    ''' Stores the four extra fields, which Form1.ButtonX4 reads from My.Settings, and hides the form:
+    ''' Form1.Adresse_laden and Adresse_speichern keep reaching its values.
     ''' </summary>
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
         With My.Settings
@@ -11,6 +12,6 @@ Public Class frmVCard
             .txtGeburtstag = txtGeburtstag.Text
             .Save()
         End With
-        Me.Close()
+        Me.Hide()
     End Sub
 End Class

@@ -155,13 +155,13 @@ Public Module App
     End Function
 
     ''' <summary>Clicks the menu, bar or pane entry that shows the item, as a user does.</summary>
-    Public Sub Click(item As DevComponents.DotNetBar.BaseItem)
-        ToolItemOf(item).PerformClick()
+    Public Sub Click(item As DevComponents.DotNetBar.BaseItem, Optional form As Form = Nothing)
+        ToolItemOf(item, form).PerformClick()
     End Sub
 
-    ''' <summary>The menu, bar or pane entry that shows the item.</summary>
-    Public Function ToolItemOf(item As DevComponents.DotNetBar.BaseItem) As ToolStripItem
-        Return Started.Controls.Cast(Of Control)().SelectMany(AddressOf AllControls).OfType(Of ToolStrip)().
+    ''' <summary>The menu, bar or pane entry that shows the item, in the main window or the given form.</summary>
+    Public Function ToolItemOf(item As DevComponents.DotNetBar.BaseItem, Optional form As Form = Nothing) As ToolStripItem
+        Return If(form, Started).Controls.Cast(Of Control)().SelectMany(AddressOf AllControls).OfType(Of ToolStrip)().
             SelectMany(Function(s) AllItems(s.Items)).First(Function(i) i.Tag Is item)
     End Function
 

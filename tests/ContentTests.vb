@@ -81,11 +81,16 @@ Public Class ContentTests
                 more.txtGeburtstag.Text = "24.12.1980"
                 Press(more, "Übernehmen")
                 Assert.False(more.Visible)
+                Main.CheckBoxX1.Checked = True
+                Settings().Reload()
+                Assert.Equal({"030999", "Muster GmbH", "Entwickler", "24.12.1980"},
+                             {Settings().txtFax, Settings().txtOrganisation, Settings().txtBeruf, Settings().txtGeburtstag})
                 Main.ButtonX4.PerformClick()
                 Dim vcard = Decode(Main.QrCodeImgControl1.Image)
                 For Each line In {"ORG:Muster GmbH", "TITLE:Entwickler", "TEL;FAX:030999", "BDAY:1980-12-24"}
                     Assert.Contains(line & vbCrLf, vcard)
                 Next
+                Main.CheckBoxX1.Checked = False
                 Main.chkCard1.Checked = True
             End Sub)
     End Sub

@@ -97,7 +97,7 @@ Public Class DialogTests
                 update.Button1.PerformClick()
             End Sub)
         Assert.True(WaitFor(Function() update.ButtonX1.Visible))
-        Assert.Equal(File.ReadAllBytes(Path.Combine(UpdateFolder, "qrcc.exe")), File.ReadAllBytes(Path.Combine(update.LocalFile, "qrcode_creator_update.exe")))
+        Assert.Equal("qrcc", Reflection.AssemblyName.GetAssemblyName(Path.Combine(update.LocalFile, "qrcode_creator_update.exe")).Name)
         Run(Sub() update.Close())
         File.WriteAllText(Path.Combine(UpdateFolder, "xojo_qr.txt"), Application.ProductVersion)
         Dim none = Answering(Sub() Click(Main.ButtonItem17))
@@ -132,6 +132,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub RatingOpensTheStarsFormWhichMailsTheRatingOrShowsTheFailure()
+        Assert.Empty(Answering(Sub() ToolItemOf(Main.RatingItem1).PerformClick()))
         Dim boxes As New List(Of String)
         Answering(Sub()
                       CType(ToolItemOf(Main.RatingItem1), ToolStripMenuItem).DropDownItems(3).PerformClick()
@@ -189,12 +190,12 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub PrintSendsTheCodeToThePrinterAndPreviewAndPageSetupOpen()
+    Public Sub PrintAfterThePreviewReachesThePrinterAndPageSetupOpens()
         Dim printed = Environment.GetEnvironmentVariable("QR_PDF_DIR")
         Dim before = If(Directory.Exists(printed), Directory.GetFiles(printed).Length, 0)
         Dim opened = Answering(Sub()
-                                   Click(Main.ButtonItem54)
                                    Click(Main.ButtonItem14)
+                                   Click(Main.ButtonItem54)
                                    Click(Main.ButtonItem16)
                                End Sub,
                                Sub(dialog)

@@ -175,7 +175,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub ClosingSavesTheLayoutAndTheWindow()
+    Public Sub ClosingOrExitSavesTheLayoutAndTheWindowWhereTheNextStartStands()
         Run(Sub()
                 Dim second As New Form1()
                 second.Show()
@@ -184,7 +184,21 @@ Public Class MainWindowTests
                 Assert.Equal(New Point(12, 34), Settings.FormPosition)
                 Assert.True(File.Exists("Panel_left.xml"))
                 Assert.True(File.Exists("Panel_right.xml"))
+                File.Delete("Panel_left.xml")
+                File.Delete("Panel_right.xml")
             End Sub)
+        Dim third = Run(Function()
+                            Dim nextStart As New Form1()
+                            nextStart.Show()
+                            Return nextStart
+                        End Function)
+        Assert.Equal(New Point(12, 34), Run(Function() third.Location))
+        Run(Sub() third.Location = New Point(56, 78))
+        Assert.StartsWith("Programm beenden", Answering(Sub() Click(third.ButtonItem5, third), Sub(box) Press(box, "Yes")).Single())
+        Assert.True(Run(Function() third.IsDisposed))
+        Assert.Equal(New Point(56, 78), Run(Function() Settings.FormPosition))
+        Assert.True(File.Exists("Panel_left.xml"))
+        Assert.True(File.Exists("Panel_right.xml"))
     End Sub
 
     <Fact>

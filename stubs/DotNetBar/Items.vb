@@ -289,7 +289,7 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    ''' <summary>Five stars in a bar; picking one sets RatingValue and raises Click.</summary>
+    ''' <summary>Five stars in a bar; picking a star count sets RatingValue and raises Click.</summary>
     Public Class RatingItem
         Inherits BaseItem
 
@@ -303,11 +303,15 @@ Namespace DevComponents.DotNetBar
                 Dim pick As New ToolStripMenuItem(New String("★"c, i))
                 AddHandler pick.Click, Sub(s, e)
                                            RatingValue = stars
-                                           OnClick(e)
+                                           MyBase.OnClick(e)
                                        End Sub
                 ToolItem.DropDownItems.Add(pick)
             Next
             RatingValue = 0
+        End Sub
+
+        ''' <summary>A click on the bar itself only opens the list of star counts.</summary>
+        Protected Overrides Sub OnClick(e As EventArgs)
         End Sub
 
         Public Property RatingValue As Double

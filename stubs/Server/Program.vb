@@ -1,7 +1,8 @@
 ' Stand-in for the outside servers that the program calls, all on this machine (127.0.0.1):
-' the update server and the geocoder (HTTP, port 80: the files of the folder www, and the places of
-' places.txt) and the mail server (SMTP, port 25, each mail saved as a file). The program's settings
-' UpdateServer, GeocodeServer and MailServer point here (see setup.sh).
+' the update server and the geocoder (HTTP, port 80: the files of the folder www, the update
+' installer stand-in built beside this server as qrcc.exe, and the places of places.txt) and the
+' mail server (SMTP, port 25, each mail saved as a file). The program's settings UpdateServer,
+' GeocodeServer and MailServer point here (see setup.sh).
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -9,6 +10,9 @@ Imports System.Text
 Imports System.Threading
 
 Public Module Program
+
+    ''' <summary>The folder of this server, with places.txt and the update installer stand-in.</summary>
+    Private ReadOnly Here As String = Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
 
     ''' <summary>Arguments: the folder of the update files, the mail folder.</summary>
     Sub Main(args As String())
@@ -58,7 +62,10 @@ Public Module Program
         stream.Flush()
     End Sub
 
-    ''' <summary>Answers /maps/api/geocode/xml?address=... by the geocoder, any other path by the file of the folder.</summary>
+    ''' <summary>
+    ''' Answers /maps/api/geocode/xml?address=... by the geocoder, /qrcc.exe by the update installer
+    ''' stand-in, any other path by the file of the folder.
+    ''' </summary>
     Private Sub ServeHttp(client As TcpClient, folder As String)
         Dim stream = client.GetStream()
         Dim request = ReadRequest(stream)
@@ -66,7 +73,8 @@ Public Module Program
             Answer(stream, "200 OK", "application/xml; charset=UTF-8", Encoding.UTF8.GetBytes(Geocode(request).ToString()))
             Return
         End If
-        Dim file = Path.Combine(folder, Path.GetFileName(request.Split("?"c)(0)))
+        Dim name = Path.GetFileName(request.Split("?"c)(0))
+        Dim file = Path.Combine(If(name = "qrcc.exe", Here, folder), name)
         If IO.File.Exists(file) Then
             Answer(stream, "200 OK", "application/octet-stream", IO.File.ReadAllBytes(file))
         Else
@@ -82,7 +90,7 @@ Public Module Program
         For Each pair In query.Substring(query.IndexOf("?"c) + 1).Split("&"c)
             If pair.StartsWith("address=") Then address = Uri.UnescapeDataString(pair.Substring(8).Replace("+", " "))
         Next
-        Dim places = IO.File.ReadAllLines(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "places.txt"), Encoding.UTF8)
+        Dim places = IO.File.ReadAllLines(Path.Combine(Here, "places.txt"), Encoding.UTF8)
         Dim found = places.Select(Function(line) line.Split(";"c)).
             Where(Function(p) address.IndexOf(p(0), StringComparison.OrdinalIgnoreCase) >= 0).
             OrderByDescending(Function(p) p(0).Length).FirstOrDefault()
