@@ -132,7 +132,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub RatingOpensTheStarsFormWhichMailsTheRatingOrShowsTheFailure()
-        Assert.Empty(Answering(Sub() ToolItemOf(Main.RatingItem1).PerformClick()))
+        Assert.Empty(Answering(Sub() Click(Main.RatingItem1)))
         Dim boxes As New List(Of String)
         Answering(Sub()
                       CType(ToolItemOf(Main.RatingItem1), ToolStripMenuItem).DropDownItems(3).PerformClick()
