@@ -64,9 +64,7 @@ Partial Public Class Form1
     Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
 
         If chkCard1.Checked = True Then
-            ' The vbCrLf sits inside the ADR value, so the line break becomes part of the encoded
-            ' address.
-            QR_Attribute = "MECARD:N:" & txtVorNach.Text & ";ADR:" & txtStrasse.Text & " " & txtPLZ.Text & " " & txtWohnort.Text & "," & txtLand.Text & vbCrLf & _
+            QR_Attribute = "MECARD:N:" & txtVorNach.Text & ";ADR:" & txtStrasse.Text & " " & txtPLZ.Text & " " & txtWohnort.Text & "," & txtLand.Text & _
                 ";TEL:" & txtTelefon.Text & ";TEL:" & txtMobil.Text & ";EMAIL:" & txtEMail.Text & ";URL:" & txtWWW.Text
         End If
         If chkVC3.Checked Then
@@ -290,9 +288,8 @@ Partial Public Class Form1
         ' A new dialog starts with an empty FileName, so Cancel leaves it empty and nothing is
         ' saved.
         If Not String.IsNullOrEmpty(SaveFileDialog1.FileName) Then
-            ' Save(String) picks the encoder from the image's own format; the extension chosen in
-            ' the filter only names the file.
-            Image.Save(SaveFileDialog1.FileName)
+            ' The file is written in the format that its extension, from the chosen filter, names.
+            Image.Save(SaveFileDialog1.FileName, Bildformat(SaveFileDialog1.FileName))
 
             If My.Settings.PfadOeffnen = True Then
                 System.Diagnostics.Process.Start("explorer", System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName))
@@ -502,7 +499,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Function PicResizeByWidth(ByVal SourceImage As String, ByVal NewWidth As Integer) As Bitmap
 
-        ' Loaded only to read the source dimensions.
+        ' Loaded to read the source dimensions and to scale from.
         Dim btmOld As New Bitmap(SourceImage) 'Bild in Speicher
         'Neue Breite in Prozent vom alten Bild ermitteln
         Dim NewHeigth As Integer
@@ -510,9 +507,10 @@ Partial Public Class Form1
         ' rounds to the even neighbour.
         NewHeigth = CDec(NewWidth / btmOld.Width) * btmOld.Height
         'Neues Bild return, skaliert in neuer Größe
-        Dim btmResized As New Bitmap(System.Drawing.Image.FromFile(SourceImage), NewWidth, NewHeigth)
+        Dim btmResized As New Bitmap(btmOld, NewWidth, NewHeigth)
         Dim bitmapnew As Bitmap
-        bitmapnew = btmResized
+        ' A copy is returned, because btmResized is disposed below.
+        bitmapnew = New Bitmap(btmResized)
         btmOld.Dispose()
         btmResized.Save(System.Windows.Forms.Application.StartupPath & "\" & "logodatei.bmp")
         btmResized.Dispose()
@@ -571,6 +569,8 @@ Partial Public Class Form1
 
                 ' PicResizeByWidth must run first, because it writes the file read here.
                 Dim bmp As Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\" & "logodatei.bmp")
+                ' Disposed at once, so the file is not kept locked for the next logo.
+                bmp.Dispose()
 
                 LogoIstDa()
                 Call Zentrieren()

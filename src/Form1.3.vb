@@ -8,10 +8,13 @@ Partial Public Class Form1
         '; QR-Code + Logo als Bilddatei speichern lassen
         '---------------------------------------------------------------------------------
         ' === mit Logografik als Bild speichern ===
-        CType(QrCodeImgControl1.Image.Clone, Image).Save(Application.StartupPath & "\QRtemp.bmp")
+        Dim qrClone As Image = CType(QrCodeImgControl1.Image.Clone, Image)
+        qrClone.Save(Application.StartupPath & "\QRtemp.bmp")
+        qrClone.Dispose()
+        ' The logo is loaded first, so a missing logo file leaves no temp image open.
+        Dim bmpLogo As Image = Image.FromFile(Application.StartupPath & "\logodatei.bmp")
         Dim qrImage As Image = Image.FromFile(Application.StartupPath & "\QRtemp.bmp")
 
-        Dim bmpLogo As Image = Image.FromFile(Application.StartupPath & "\logodatei.bmp")
         Dim canvasSize As Size = New Size(qrImage.Width, qrImage.Height)
         Dim bmpCanvas As Bitmap = New Bitmap(canvasSize.Width, canvasSize.Height)
         Dim imgCanvas As Graphics = Graphics.FromImage(bmpCanvas)
@@ -37,14 +40,14 @@ Partial Public Class Form1
 
         ' Bild mit Logo speichern
         If Not String.IsNullOrEmpty(saveFileDialog1.FileName) Then
-            ' Save without a format uses the bitmap's raw format. For a bitmap created in memory,
-            ' GDI+ falls back to the PNG encoder, so the chosen filter only decides the file
-            ' extension.
-            bmpCanvas.Save(saveFileDialog1.FileName)
+            ' The file is written in the format that its extension, from the chosen filter, names.
+            bmpCanvas.Save(saveFileDialog1.FileName, Bildformat(saveFileDialog1.FileName))
             ' When the PfadOeffnen setting is on, Explorer opens the folder that holds the saved
             ' file.
             If My.Settings.PfadOeffnen = True Then Process.Start("explorer", Path.GetDirectoryName(saveFileDialog1.FileName))
         End If
+        imgCanvas.Dispose()
+        bmpCanvas.Dispose()
         qrImage.Dispose()
         bmpLogo.Dispose()
     End Sub
@@ -57,8 +60,9 @@ Partial Public Class Form1
 
         Try
             ' Image data is not validated here. If decoding fails, the Catch closes the stream and
-            ' PictureBox1 keeps its previous image.
-            PictureBox1.Image = Image.FromStream(fs, False, False)
+            ' PictureBox1 keeps its previous image. The picture box gets a copy, because an image
+            ' read from a stream needs that stream for as long as it is drawn.
+            PictureBox1.Image = New Bitmap(Image.FromStream(fs, False, False))
             PictureBox1.SizeMode = PictureBoxSizeMode.AutoSize
         Catch ex As Exception
             fs.Close()
@@ -72,9 +76,11 @@ Partial Public Class Form1
     Private Sub ButtonX8_Click(sender As Object, e As EventArgs) Handles ButtonX8.Click
         '; QR-Code + Logo in Zwischenablage kopieren
         '--------------------------------------------
-        CType(QrCodeImgControl1.Image.Clone, Image).Save(Application.StartupPath & "\QRtemp.bmp")
-        Dim qrImage As Image = Image.FromFile(Application.StartupPath & "\QRtemp.bmp")
+        Dim qrClone As Image = CType(QrCodeImgControl1.Image.Clone, Image)
+        qrClone.Save(Application.StartupPath & "\QRtemp.bmp")
+        qrClone.Dispose()
         Dim bmpLogo As Image = Image.FromFile(Application.StartupPath & "\logodatei.bmp")
+        Dim qrImage As Image = Image.FromFile(Application.StartupPath & "\QRtemp.bmp")
         Dim canvasSize As Size = New Size(qrImage.Width, qrImage.Height)
         Dim bmpCanvas As Bitmap = New Bitmap(canvasSize.Width, canvasSize.Height)
         Dim imgCanvas As Graphics = Graphics.FromImage(bmpCanvas)
@@ -84,12 +90,12 @@ Partial Public Class Form1
         Dim yStr As Integer = (qrImage.Height / 2 - (bmpLogo.Height / 2))
 
         imgCanvas.DrawImage(bmpLogo, xStr, yStr)
+        imgCanvas.Dispose()
 
         ' Clearing first means the clipboard ends up holding only the bitmap.
         Clipboard.Clear() ' Zwischenablage leeren bevor Bild kopiert wird
-        ' SetDataObject without the copy flag leaves the data owned by this process, so it is not
-        ' kept on the clipboard after the application exits.
-        Clipboard.SetDataObject(bmpCanvas) ' QR-Code als Bild in Zwischenablage kopieren
+        ' With the copy flag, the image stays on the clipboard after the application exits.
+        Clipboard.SetDataObject(bmpCanvas, True) ' QR-Code als Bild in Zwischenablage kopieren
         'QRcode kopiert in Zwischenablage
 
         ToastNotification.ToastBackColor = Color.DodgerBlue
@@ -183,9 +189,9 @@ Partial Public Class Form1
             Case ""
                 Return Nothing
         End Select
-        ' Each delimiter becomes "+,". With the default ",", "Hauptstr. 1,Berlin" becomes
-        ' "Hauptstr. 1+,Berlin", placed between the two fixed parts.
-        Dim gcadrStrr = gcadrBeg & "+" & Replace(adrString, delim, "+,") & gcadrAdd
+        ' The address is URL-encoded and each delimiter becomes "+,". With the default ",",
+        ' "Hauptstr. 1,Berlin" becomes "Hauptstr.%201+,Berlin", placed between the two fixed parts.
+        Dim gcadrStrr = gcadrBeg & "+" & Replace(Uri.EscapeDataString(adrString), Uri.EscapeDataString(delim), "+,") & gcadrAdd
         Dim xml As XDocument = XDocument.Load(gcadrStrr)
         ' First throws when the response holds no "location" element, and that error reaches the
         ' caller's Catch.
@@ -228,9 +234,14 @@ Partial Public Class Form1
         CodeText = CodeText & "METHOD:PUBLISH" & vbNewLine
         CodeText = CodeText & "BEGIN:VEVENT" & vbNewLine
         ' Date and time come from separate controls and are joined as yyyyMMdd "T" HHmmss, with no
-        ' time-zone suffix.
-        CodeText = CodeText & "DTSTART:" & Format(DateStart.Value, "yyyyMMdd") & "T" & Format(TimeStart.Value, "HHmmss") & vbNewLine
-        CodeText = CodeText & "DTEND:" & Format(DateEnde.Value, "yyyyMMdd") & "T" & Format(TimeEnde.Value, "HHmmss") & vbNewLine
+        ' time-zone suffix. A full-day event has dates alone, and its end is the day after the last.
+        If chkFullDay.Checked = True Then
+            CodeText = CodeText & "DTSTART;VALUE=DATE:" & Format(DateStart.Value, "yyyyMMdd") & vbNewLine
+            CodeText = CodeText & "DTEND;VALUE=DATE:" & Format(DateEnde.Value.AddDays(1), "yyyyMMdd") & vbNewLine
+        Else
+            CodeText = CodeText & "DTSTART:" & Format(DateStart.Value, "yyyyMMdd") & "T" & Format(TimeStart.Value, "HHmmss") & vbNewLine
+            CodeText = CodeText & "DTEND:" & Format(DateEnde.Value, "yyyyMMdd") & "T" & Format(TimeEnde.Value, "HHmmss") & vbNewLine
+        End If
         CodeText = CodeText & "SUMMARY:" & txtTerminZusammen.Text & vbNewLine
         CodeText = CodeText & "LOCATION:" & txtTerminWo.Text & vbNewLine
         CodeText = CodeText & "DESCRIPTION:" & RetTerminBeschreibung & vbNewLine
@@ -245,8 +256,8 @@ Partial Public Class Form1
         If chkFullDay.Checked = True Then
             TimeStart.Enabled = False
             TimeEnde.Enabled = False
-            ' With a full-day event the time fields are cleared and disabled. ButtonX11 still
-            ' formats their Value.
+            ' With a full-day event the time fields are cleared and disabled. ButtonX11 then writes
+            ' the dates alone.
             TimeStart.Text = ""
             TimeEnde.Text = ""
         Else
@@ -272,27 +283,27 @@ Partial Public Class Form1
         ppBetrag = txtPPBetrag.Text
         txtPPBetrag.Text = Replace(ppBetrag, ",", ".")
 
-        ' Field values are concatenated into the query as typed, so the link opened here matches
+        ' Field values are URL-encoded into the query the same way, so the link opened here matches
         ' the one ButtonX13 puts into the code.
         System.Diagnostics.Process.Start("https://www.paypal.com/cgi-bin/webscr?business=" &
-                                         txtPPAccount.Text &
+                                         Uri.EscapeDataString(txtPPAccount.Text) &
                                          "&cmd=_xclick" &
                                          "&amount=" &
-                                         txtPPBetrag.Text &
+                                         Uri.EscapeDataString(txtPPBetrag.Text) &
                                          "&item_name=" &
-                                         txtPPArtikel.Text &
+                                         Uri.EscapeDataString(txtPPArtikel.Text) &
                                          "&currency_code=" &
                                          comWaehrung.Text &
                                          "&add=1")
     End Sub
 
     Private Sub ButtonX15_Click(sender As Object, e As EventArgs) Handles ButtonX15.Click    ' PayPal-Spende URL-Link
-        System.Diagnostics.Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_donations&business=" & txtPPSAccount.Text & "&lc=DE&item_name=" & txtPPSArtikel.Text & "&item_number=" & txtPPSArtikelnr.Text & "&no_note=0&currency_code=" & comPPSWaehrung.Text & "&bn=PP%2dDonationsBF%3abtn_donateCC_LG%2egif%3aNonHostedGuest")
+        System.Diagnostics.Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_donations&business=" & Uri.EscapeDataString(txtPPSAccount.Text) & "&lc=DE&item_name=" & Uri.EscapeDataString(txtPPSArtikel.Text) & "&item_number=" & Uri.EscapeDataString(txtPPSArtikelnr.Text) & "&no_note=0&currency_code=" & comPPSWaehrung.Text & "&bn=PP%2dDonationsBF%3abtn_donateCC_LG%2egif%3aNonHostedGuest")
     End Sub
 
     Private Sub ButtonX14_Click(sender As Object, e As EventArgs) Handles ButtonX14.Click  ' PayPal-Spende QR-Code
         ' QR-Code-Text senden
-        QrCodeImgControl1.Text = "https://www.paypal.com/cgi-bin/webscr?cmd=_donations&business=" & txtPPSAccount.Text & "&lc=DE&item_name=" & txtPPSArtikel.Text & "&item_number=" & txtPPSArtikelnr.Text & "&no_note=0&currency_code=" & comPPSWaehrung.Text & "&bn=PP%2dDonationsBF%3abtn_donateCC_LG%2egif%3aNonHostedGuest"
+        QrCodeImgControl1.Text = "https://www.paypal.com/cgi-bin/webscr?cmd=_donations&business=" & Uri.EscapeDataString(txtPPSAccount.Text) & "&lc=DE&item_name=" & Uri.EscapeDataString(txtPPSArtikel.Text) & "&item_number=" & Uri.EscapeDataString(txtPPSArtikelnr.Text) & "&no_note=0&currency_code=" & comPPSWaehrung.Text & "&bn=PP%2dDonationsBF%3abtn_donateCC_LG%2egif%3aNonHostedGuest"
     End Sub
 
     Private Sub ButtonX13_Click(sender As Object, e As EventArgs) Handles ButtonX13.Click  ' PayPal QR-Code
@@ -304,12 +315,12 @@ Partial Public Class Form1
         txtPPBetrag.Text = Replace(ppBetrag, ",", ".")
         QrCodeImgControl1.Text = "https://www.paypal.com/cgi-bin/webscr" &
                                  "?business=" &
-                                 txtPPAccount.Text &
+                                 Uri.EscapeDataString(txtPPAccount.Text) &
                                  "&cmd=_xclick" &
                                  "&amount=" &
-                                 txtPPBetrag.Text &
+                                 Uri.EscapeDataString(txtPPBetrag.Text) &
                                  "&item_name=" &
-                                 txtPPArtikel.Text &
+                                 Uri.EscapeDataString(txtPPArtikel.Text) &
                                  "&currency_code=" &
                                  comWaehrung.Text &
                                  "&add=1"

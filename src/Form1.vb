@@ -53,9 +53,11 @@ Partial Public Class Form1
         NavigationPane1.SaveLayout("Panel_left.xml")
         NavigationPane2.SaveLayout("Panel_right.xml")
 
-        My.Settings.FormPosition = Me.Location
-        My.Settings.FormWidth = Me.Width
-        My.Settings.FormHeight = Me.Height
+        ' A minimised window stands off screen, so its place and size from before are stored.
+        Dim bounds As Rectangle = If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds, Me.Bounds)
+        My.Settings.FormPosition = bounds.Location
+        My.Settings.FormWidth = bounds.Width
+        My.Settings.FormHeight = bounds.Height
         My.Settings.QRGroesse = ComboBoxEx3.SelectedIndex
         My.Settings.Save()
 
@@ -307,8 +309,8 @@ Partial Public Class Form1
 
     Private Sub ButtonItem10_Click(sender As Object, e As EventArgs) Handles ButtonItem10.Click
         System.Windows.Forms.Clipboard.Clear()
-        ' Without the copy flag, the image stays on the clipboard only while this process runs.
-        System.Windows.Forms.Clipboard.SetDataObject(QrCodeImgControl1.Image)
+        ' With the copy flag, the image stays on the clipboard after this process ends.
+        System.Windows.Forms.Clipboard.SetDataObject(QrCodeImgControl1.Image, True)
         ' Mitteilung ausgeben 
         DevComponents.DotNetBar.ToastNotification.ToastBackColor = Color.DodgerBlue
         DevComponents.DotNetBar.ToastNotification.Show(Me, "QR-Code erfolgreich in die Zwischenablage kopiert. " & vbNewLine & vbNewLine & _
@@ -338,15 +340,15 @@ Partial Public Class Form1
 
 
     Private Sub ColorCombControl1_SelectedColorChanged(sender As Object, e As EventArgs) Handles ColorCombControl1.SelectedColorChanged
-        ' The pen's brush carries the selected colour. This one paints the light modules, and
+        ' The brush carries the selected colour. This one paints the light modules, and
         ' ColorCombControl2 paints the dark ones.
-        Dim good1 As System.Drawing.Brush = New System.Drawing.Pen(ColorCombControl1.SelectedColor).Brush
+        Dim good1 As System.Drawing.Brush = New System.Drawing.SolidBrush(ColorCombControl1.SelectedColor)
 
         QrCodeImgControl1.LightBrush = good1
     End Sub
 
     Private Sub ColorCombControl2_SelectedColorChanged(sender As Object, e As EventArgs) Handles ColorCombControl2.SelectedColorChanged
-        Dim good2 As System.Drawing.Brush = New System.Drawing.Pen(ColorCombControl2.SelectedColor).Brush
+        Dim good2 As System.Drawing.Brush = New System.Drawing.SolidBrush(ColorCombControl2.SelectedColor)
 
         QrCodeImgControl1.DarkBrush = good2
     End Sub
@@ -363,7 +365,7 @@ Partial Public Class Form1
         ' checked.
         If (Not String.IsNullOrEmpty(svBild.FileName)) Then
             'enkodiert die Grafik
-            currentImage.Save(svBild.FileName)
+            currentImage.Save(svBild.FileName, Bildformat(svBild.FileName))
             'öffnet den Ordner, in welchem der QR-Code gespeichert 
             If My.Settings.PfadOeffnen = True Then
                 Process.Start("explorer", System.IO.Path.GetDirectoryName(svBild.FileName))

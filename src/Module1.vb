@@ -94,4 +94,18 @@ Module Module1
         End If
     End Function
 
+    ''' <summary>
+    ''' The format that the extension of a saved image names (.jpg, .bmp, else PNG). The save
+    ''' dialogs add the extension of the chosen filter, so the file holds what its name says.
+    ''' </summary>
+    Public Function Bildformat(sDatei As String) As System.Drawing.Imaging.ImageFormat
+        Select Case LCase(System.IO.Path.GetExtension(sDatei))
+            Case ".jpg"
+                Return System.Drawing.Imaging.ImageFormat.Jpeg
+            Case ".bmp"
+                Return System.Drawing.Imaging.ImageFormat.Bmp
+        End Select
+        Return System.Drawing.Imaging.ImageFormat.Png
+    End Function
+
 End Module

@@ -5,14 +5,14 @@ Public Class frmCoding
     ''' </summary>
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         Dim X As String = RichTextBox1.Text
-        X = Replace(X, Chr(13) & Chr(10), vbCrLf)
+        X = Replace(Replace(X, Chr(13) & Chr(10), Chr(10)), Chr(10), vbCrLf)
         frmCodingTest.QrCodeImgControl1.Text = X
         frmCodingTest.ShowDialog()
     End Sub
 
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         Dim X As String = RichTextBox1.Text
-        X = Replace(X, Chr(13) & Chr(10), vbCrLf)
+        X = Replace(Replace(X, Chr(13) & Chr(10), Chr(10)), Chr(10), vbCrLf)
         Form1.QrCodeImgControl1.Text = X
         Me.Close()
     End Sub
@@ -45,7 +45,8 @@ Public Class frmCoding
 
         If RichTextBox1.Text.Length > 0 Then
             Dim sWord As String
-            ' Select moves the caret, so its position is saved here and restored at the end.
+            ' Select moves the caret and selects the match, so its position is saved here and restored
+            ' at the end with nothing selected.
             Dim nPosition As Integer = RichTextBox1.SelectionStart
             RichTextBox1.Select(0, RichTextBox1.Text.Length)
             RichTextBox1.SelectionColor = Color.White
@@ -97,7 +98,7 @@ Public Class frmCoding
             Next
 
 
-            RichTextBox1.SelectionStart = nPosition
+            RichTextBox1.Select(nPosition, 0)
         End If
 
     End Sub

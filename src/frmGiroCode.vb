@@ -12,8 +12,9 @@ Public Class frmGiroCode
         Form1.QR_Attribute &= txtBIC.Text & vbNewLine
         Form1.QR_Attribute &= txtEmpfaenger.Text & vbNewLine
         Form1.QR_Attribute &= Replace(txtIBAN.Text, " ", "") & vbNewLine
-        ' The payload needs a dot as decimal separator, so "12,50" becomes "EUR12.50".
-        Form1.QR_Attribute &= "EUR" & Replace(txtBetrag.Text, ",", ".") & vbNewLine
+        ' The payload needs a dot as decimal separator, so "12,50" becomes "EUR12.50". Without an
+        ' amount the line stays empty.
+        Form1.QR_Attribute &= If(txtBetrag.Text = "", "", "EUR" & Replace(txtBetrag.Text, ",", ".")) & vbNewLine
         Form1.QR_Attribute &= "CHAR" & vbNewLine
         Form1.QR_Attribute &= Replace(txtReferenz.Text, " ", "") & vbNewLine
         Form1.QR_Attribute &= txtVerwendungszweck.Text & vbNewLine

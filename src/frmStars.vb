@@ -20,25 +20,27 @@ Public Class frmStars
 
             MessageBoxEx.EnableGlass = False
 
-            Dim mail As New System.Net.Mail.MailMessage
-            EMailText()
+            Using mail As New System.Net.Mail.MailMessage
+                EMailText()
 
-            mail.From = New System.Net.Mail.MailAddress("support@mailservice.example")
-            mail.To.Add("bestellung@mailservice.example")
-            mail.Bcc.Add("info@mailservice.example")
+                mail.From = New System.Net.Mail.MailAddress("support@mailservice.example")
+                mail.To.Add("bestellung@mailservice.example")
+                mail.Bcc.Add("info@mailservice.example")
 
-            mail.Subject = "Bewertung von QR-Code Creator V" & Application.ProductVersion
+                mail.Subject = "Bewertung von QR-Code Creator V" & Application.ProductVersion
 
-            mail.IsBodyHtml = True
-            mail.Body = MailText
+                mail.IsBodyHtml = True
+                mail.Body = MailText
 
-            Dim SmtpMail As New System.Net.Mail.SmtpClient(My.Settings.MailServer)
-            SmtpMail.Port = 25
-            SmtpMail.EnableSsl = False
+                Using SmtpMail As New System.Net.Mail.SmtpClient(My.Settings.MailServer)
+                    SmtpMail.Port = 25
+                    SmtpMail.EnableSsl = True
 
-            SmtpMail.Credentials = New System.Net.NetworkCredential("sender@mailservice.example", "SMTP_PASSWORD_PLACEHOLDER")
+                    SmtpMail.Credentials = New System.Net.NetworkCredential("sender@mailservice.example", My.Settings.MailPassword)
 
-            SmtpMail.Send(mail)
+                    SmtpMail.Send(mail)
+                End Using
+            End Using
 
             MessageBoxEx.Show("Vielen Dank, wir haben Ihre Bewertung erhalten." & vbNewLine &
                               "Wenn Sie eine E-Mail Adresse angegeben haben," & vbNewLine &

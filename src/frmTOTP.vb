@@ -5,7 +5,7 @@ Public Class frmTOTP
     End Sub
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
-        Form1.QR_Attribute = "otpauth://totp/Vault:" & txtTOTPmail.Text & "?secret=" & txtTOTPsecret.Text & "&issuer=" & txtTOTPissuer.Text
+        Form1.QR_Attribute = "otpauth://totp/Vault:" & Uri.EscapeDataString(txtTOTPmail.Text) & "?secret=" & txtTOTPsecret.Text & "&issuer=" & Uri.EscapeDataString(txtTOTPissuer.Text)
         Form1.QrCodeImgControl1.Text = Form1.QR_Attribute
 
         If CheckBoxX1.Checked = True Then

@@ -28,7 +28,7 @@ Public Class ContentTests
                                  FillContact()
                                  Main.chkCard1.Checked = True
                                  Main.ButtonX4.PerformClick()
-                                 Assert.Equal("MECARD:N:Muster, Max;ADR:Hauptstr. 1 12345 Berlin,Deutschland" & vbCrLf & ";TEL:030123;TEL:0170123;EMAIL:max@example.org;URL:www.example.org",
+                                 Assert.Equal("MECARD:N:Muster, Max;ADR:Hauptstr. 1 12345 Berlin,Deutschland;TEL:030123;TEL:0170123;EMAIL:max@example.org;URL:www.example.org",
                                               Decode(Main.QrCodeImgControl1.Image))
                                  Main.chkVC3.Checked = True
                                  Assert.False(Main.chkCard1.Checked)
@@ -137,7 +137,7 @@ Public Class ContentTests
     End Sub
 
     <Fact>
-    Public Sub CalendarEventIsBuiltAndAFullDayDisablesTheTimes()
+    Public Sub CalendarEventIsBuiltAndAFullDayHasDatesAlone()
         Run(Sub()
                 Click(Main.ButtonItem27)
                 Main.DateStart.Value = New DateTime(2026, 12, 24)
@@ -157,6 +157,10 @@ Public Class ContentTests
                 Assert.False(Main.TimeStart.Enabled)
                 Assert.Equal("", Main.TimeEnde.Text)
                 Assert.Equal(18, Main.TimeStart.Value.Hour)
+                Main.ButtonX11.PerformClick()
+                Dim fullDay = Decode(Main.QrCodeImgControl1.Image)
+                Assert.Contains("DTSTART;VALUE=DATE:20261224" & vbNewLine & "DTEND;VALUE=DATE:20261226" & vbNewLine, fullDay)
+                Assert.DoesNotContain("T183000", fullDay)
                 Main.chkFullDay.Checked = False
                 Assert.True(Main.TimeEnde.Enabled)
             End Sub)
@@ -193,7 +197,7 @@ Public Class ContentTests
                 Main.txtPPSArtikelnr.Text = "7"
                 Main.comPPSWaehrung.SelectedIndex = 1
                 Main.ButtonX14.PerformClick()
-                Assert.Equal("https://www.paypal.com/cgi-bin/webscr?cmd=_donations&business=spende@example.org&lc=DE&item_name=Hilfe&item_number=7&no_note=0&currency_code=USD&bn=PP%2dDonationsBF%3abtn_donateCC_LG%2egif%3aNonHostedGuest",
+                Assert.Equal("https://www.paypal.com/cgi-bin/webscr?cmd=_donations&business=spende%40example.org&lc=DE&item_name=Hilfe&item_number=7&no_note=0&currency_code=USD&bn=PP%2dDonationsBF%3abtn_donateCC_LG%2egif%3aNonHostedGuest",
                              Decode(Main.QrCodeImgControl1.Image))
                 Assert.True(Main.ButtonX15.Enabled)
             End Sub)

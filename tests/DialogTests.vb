@@ -37,8 +37,12 @@ Public Class DialogTests
                       form.txtBIC.Text = "COBADEFFXXX"
                       form.txtEmpfaenger.Text = "Max Muster"
                       form.txtIBAN.Text = "DE89 3704 0044 0532 0130 00"
-                      form.txtBetrag.Text = "12,50"
                       form.txtVerwendungszweck.Text = "Rechnung 1"
+                      form.CheckBoxX1.Checked = False
+                      Press(form, "QR-Code generieren")
+                      ' Without an amount the amount line stays empty.
+                      Assert.Contains(vbNewLine & "DE89370400440532013000" & vbNewLine & vbNewLine & "CHAR" & vbNewLine, Decode(Main.QrCodeImgControl1.Image))
+                      form.txtBetrag.Text = "12,50"
                       form.CheckBoxX1.Checked = True
                       Press(form, "QR-Code generieren")
                   End Sub)
@@ -61,7 +65,7 @@ Public Class DialogTests
                       Assert.True(totp.txtTOTPsecret.UseSystemPasswordChar)
                       Press(totp, "QR-Code generieren")
                   End Sub)
-        Assert.Equal("otpauth://totp/Vault:max@example.org?secret=JBSWY3DPEHPK3PXP&issuer=Muster", Run(Function() Decode(Main.QrCodeImgControl1.Image)))
+        Assert.Equal("otpauth://totp/Vault:max%40example.org?secret=JBSWY3DPEHPK3PXP&issuer=Muster", Run(Function() Decode(Main.QrCodeImgControl1.Image)))
     End Sub
 
     <Fact>
@@ -76,6 +80,8 @@ Public Class DialogTests
                       End If
                       Dim editor = CType(dialog, frmCoding)
                       editor.RichTextBox1.Text = "x = 1"
+                      ' Colouring leaves nothing selected, so the next key adds to the text.
+                      Assert.Equal(0, editor.RichTextBox1.SelectionLength)
                       editor.RichTextBox1.Select(2, 1)
                       Assert.Equal(Color.Yellow.ToArgb(), editor.RichTextBox1.SelectionColor.ToArgb())
                       Press(editor, "QR-Code testen...")

@@ -103,7 +103,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesTheImageAndOpensTheFolderWhenAsked()
+    Public Sub SaveWritesTheImageInTheNamedFormatAndOpensTheFolderWhenAsked()
         Dim file = Path.Combine(Path.GetTempPath(), "qr-gespeichert.png")
         IO.File.Delete(file)
         Run(Sub()
@@ -116,6 +116,10 @@ Public Class MainWindowTests
                       Main.ButtonX3.PerformClick()
                   End Sub, Sub(dialog) ChooseFile(dialog, file))
         Assert.Equal("Gespeichert", Run(Function() Decode(Image.FromFile(file))))
+        Dim jpg = Path.Combine(Path.GetTempPath(), "qr-gespeichert.jpg")
+        IO.File.Delete(jpg)
+        Answering(Sub() Click(Main.ButtonItem4), Sub(dialog) ChooseFile(dialog, jpg))
+        Assert.Equal({&HFF, &HD8}, IO.File.ReadAllBytes(jpg).Take(2).Select(Function(b) CInt(b)).ToArray())
         Run(Sub() Click(Main.ButtonItem48))
         Assert.False(Run(Function() Settings.PfadOeffnen))
     End Sub

@@ -392,6 +392,15 @@ Namespace My
                 Return CType(Me("MailServer"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property MailPassword() As String
+            Get
+                Return CType(Me("MailPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -1,11 +1,15 @@
 ' Stand-in for the outside servers that the program calls, all on this machine (127.0.0.1):
 ' the update server and the geocoder (HTTP, port 80: the files of the folder www, the update
 ' installer stand-in built beside this server as qrcc.exe, and the places of places.txt) and the
-' mail server (SMTP, port 25, each mail saved as a file). The program's settings UpdateServer,
-' GeocodeServer and MailServer point here (see setup.sh).
+' mail server (SMTP with STARTTLS, port 25, each mail saved as a file). The program's settings
+' UpdateServer, GeocodeServer and MailServer point here (see setup.sh, which also makes the mail
+' server's certificate).
 Imports System.IO
 Imports System.Net
+Imports System.Net.Security
 Imports System.Net.Sockets
+Imports System.Security.Authentication
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Text
 Imports System.Threading
 
@@ -13,6 +17,9 @@ Public Module Program
 
     ''' <summary>The folder of this server, with places.txt and the update installer stand-in.</summary>
     Private ReadOnly Here As String = Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
+
+    ''' <summary>The mail server's certificate, made by setup.sh.</summary>
+    Private Const MailCertificate As String = "/var/lib/qr-standin/mail.pfx"
 
     ''' <summary>Arguments: the folder of the update files, the mail folder.</summary>
     Sub Main(args As String())
@@ -100,9 +107,13 @@ Public Module Program
                </GeocodeResponse>
     End Function
 
-    ''' <summary>Takes mail by SMTP and saves each message as a .eml file in the folder.</summary>
+    ''' <summary>
+    ''' Takes mail by SMTP and saves each message as a .eml file in the folder. As mail servers that
+    ''' take a password do, it takes a mail only after STARTTLS has made the connection secure.
+    ''' </summary>
     Private Sub ServeMail(client As TcpClient, folder As String)
-        Dim stream = client.GetStream()
+        Dim stream As Stream = client.GetStream()
+        Dim secure = False
         Dim reader As New StreamReader(stream, Encoding.ASCII)
         Dim writer As New StreamWriter(stream, Encoding.ASCII) With {.AutoFlush = True, .NewLine = vbCrLf}
         writer.WriteLine("220 localhost SMTP stand-in")
@@ -112,7 +123,18 @@ Public Module Program
             Dim verb = line.Split(" "c)(0).ToUpperInvariant()
             Select Case verb
                 Case "EHLO", "HELO"
-                    writer.WriteLine("250 localhost")
+                    writer.WriteLine(If(secure, "250 localhost", "250-localhost" & vbCrLf & "250 STARTTLS"))
+                Case "STARTTLS"
+                    writer.WriteLine("220 Ready to start TLS")
+                    Dim tls As New SslStream(stream)
+                    ' Mono's SmtpClient offers TLS 1.0 at most.
+                    tls.AuthenticateAsServer(New X509Certificate2(MailCertificate, "standin"), False, SslProtocols.Tls Or SslProtocols.Tls12, False)
+                    stream = tls
+                    secure = True
+                    reader = New StreamReader(stream, Encoding.ASCII)
+                    writer = New StreamWriter(stream, Encoding.ASCII) With {.AutoFlush = True, .NewLine = vbCrLf}
+                Case "MAIL"
+                    writer.WriteLine(If(secure, "250 OK", "530 Must issue a STARTTLS command first"))
                 Case "DATA"
                     writer.WriteLine("354 End data with <CR><LF>.<CR><LF>")
                     Dim message As New StringBuilder
