@@ -1,4 +1,0 @@
-Partial Class Form1
-    Inherits DevComponents.DotNetBar.OfficeForm
-
-End Class
