@@ -16,28 +16,25 @@ Partial Public Class Form1
     ''' page setup move it but never scale it.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim page As Graphics = e.Graphics
         Dim theImage As Image = QrCodeImgControl1.Image
         e.Graphics.DrawString("QR-Code Creator V" & Application.ProductVersion & "  -  FREEWARE  (www.qr-freeware.example)",
         Me.Font, Brushes.Black, 30, 30)
-        Dim ev As New Point(e.MarginBounds.Left, e.MarginBounds.Top)
-        Dim newimage As New Rectangle(ev.X, ev.Y, theImage.Width, theImage.Height)
-        page.DrawImage(theImage, newimage)
+        Dim imageBounds As New Rectangle(e.MarginBounds.Left, e.MarginBounds.Top, theImage.Width, theImage.Height)
+        e.Graphics.DrawImage(theImage, imageBounds)
     End Sub
 
     Private Sub ButtonItem14_Click(sender As Object, e As EventArgs) Handles ButtonItem14.Click
-        Dim ppd = PrintPreviewDialog1
-        ppd.UseAntiAlias = True
-        ppd.StartPosition = FormStartPosition.CenterParent
+        PrintPreviewDialog1.UseAntiAlias = True
+        PrintPreviewDialog1.StartPosition = FormStartPosition.CenterParent
         ' Setting Zoom after AutoZoom switches AutoZoom off again, so the preview opens at 50 %.
-        ppd.PrintPreviewControl.AutoZoom = True
-        ppd.PrintPreviewControl.Zoom = 0.5
-        ppd.Width = 500
-        ppd.Height = 650
+        PrintPreviewDialog1.PrintPreviewControl.AutoZoom = True
+        PrintPreviewDialog1.PrintPreviewControl.Zoom = 0.5
+        PrintPreviewDialog1.Width = 500
+        PrintPreviewDialog1.Height = 650
         ' The preview puts its own print controller into the document; the printer's comes back after it.
         Dim controller = PrintDocument1.PrintController
-        ppd.Document = PrintDocument1
-        ppd.ShowDialog()
+        PrintPreviewDialog1.Document = PrintDocument1
+        PrintPreviewDialog1.ShowDialog()
         PrintDocument1.PrintController = controller
     End Sub
 
@@ -48,9 +45,8 @@ Partial Public Class Form1
 
     Private Sub ButtonItem15_Click(sender As Object, e As EventArgs) Handles ButtonItem15.Click
         If PrintDialog1.ShowDialog = DialogResult.OK Then
-            Dim pd = PrintDocument1
-            pd.DocumentName = "QR-Code ausdrucken"
-            pd.Print()
+            PrintDocument1.DocumentName = "QR-Code ausdrucken"
+            PrintDocument1.Print()
         End If
     End Sub
 #End Region
@@ -113,10 +109,7 @@ Partial Public Class Form1
         End If
 
         'Wenn nötig, können Sonderzeichen oder Umlaute hier als Ersatzzeichen programmiert werden
-        Dim Neu As String = Replace(QR_Attribute, "ü", "ü")
-
-
-        QrCodeImgControl1.Text = Neu
+        QrCodeImgControl1.Text = Replace(QR_Attribute, "ü", "ü")
         If CheckBoxX1.Checked = True Then
             ' Adresse_speichern2 leaves the four frmVCard fields in the settings untouched.
             Adresse_speichern2()
@@ -136,11 +129,11 @@ Partial Public Class Form1
         If Datum.Length = 0 Then
             Exit Function
         End If
-        J = Datum.Substring(0, 2)
+        T = Datum.Substring(0, 2)
         M = Datum.Substring(3, 2)
-        T = Datum.Substring(6, 4)
+        J = Datum.Substring(6, 4)
 
-        Engl_Datum = T & "-" & M & "-" & J
+        Engl_Datum = J & "-" & M & "-" & T
     End Function
 #End Region
 #Region "Kurzwahl Copyright im Info Menü"
@@ -280,22 +273,22 @@ Partial Public Class Form1
 
         ' The image is cloned, so disposing it below does not touch the bitmap shown in the
         ' control.
-        Dim Image As Image = DirectCast(QrCodeImgControl1.Image.Clone(), Image)
-        Dim SaveFileDialog1 As New SaveFileDialog
-        SaveFileDialog1.AddExtension = True
-        SaveFileDialog1.Filter = "Image JPG (*.jpg)|*.jpg|Image PNG (*.png)|*.png|Image BMP (*.bmp)|*.bmp"
-        SaveFileDialog1.ShowDialog()
+        Dim currentImage As Image = DirectCast(QrCodeImgControl1.Image.Clone(), Image)
+        Dim svBild As New SaveFileDialog
+        svBild.AddExtension = True
+        svBild.Filter = "Image JPG (*.jpg)|*.jpg|Image PNG (*.png)|*.png|Image BMP (*.bmp)|*.bmp"
+        svBild.ShowDialog()
         ' A new dialog starts with an empty FileName, so Cancel leaves it empty and nothing is
         ' saved.
-        If Not String.IsNullOrEmpty(SaveFileDialog1.FileName) Then
+        If Not String.IsNullOrEmpty(svBild.FileName) Then
             ' The file is written in the format that its extension, from the chosen filter, names.
-            Image.Save(SaveFileDialog1.FileName, Bildformat(SaveFileDialog1.FileName))
+            currentImage.Save(svBild.FileName, Bildformat(svBild.FileName))
 
             If My.Settings.PfadOeffnen = True Then
-                System.Diagnostics.Process.Start("explorer", System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName))
+                System.Diagnostics.Process.Start("explorer", System.IO.Path.GetDirectoryName(svBild.FileName))
             End If
         End If
-        Image.Dispose()
+        currentImage.Dispose()
     End Sub
 
 #Region "Kurzwahl für Forum"
@@ -482,11 +475,9 @@ Partial Public Class Form1
 
     Private Sub ButtonX5_Click(sender As Object, e As EventArgs) Handles ButtonX5.Click
 
-        Dim S As String = ""
         ' The Boolean is concatenated as "True" or "False". The encryption type is taken verbatim
         ' from the combo box text.
-        S = "WIFI:T:" & cmbVerschluesselung.Text & ";S:" & txtSSID.Text & ";P:" & txtNetzwerkKey.Text & ";H:" & chkSSIDhidden.Checked & ";"
-        QrCodeImgControl1.Text = S
+        QrCodeImgControl1.Text = "WIFI:T:" & cmbVerschluesselung.Text & ";S:" & txtSSID.Text & ";P:" & txtNetzwerkKey.Text & ";H:" & chkSSIDhidden.Checked & ";"
     End Sub
 
     Private Sub ButtonItem22_Click(sender As Object, e As EventArgs) Handles ButtonItem22.Click
@@ -502,17 +493,17 @@ Partial Public Class Form1
         ' Loaded to read the source dimensions and to scale from.
         Dim btmOld As New Bitmap(SourceImage) 'Bild in Speicher
         'Neue Breite in Prozent vom alten Bild ermitteln
-        Dim NewHeigth As Integer
+        Dim NewHeight As Integer
         ' The Decimal result is converted to Integer with banker's rounding, so a height of x.5
         ' rounds to the even neighbour.
-        NewHeigth = CDec(NewWidth / btmOld.Width) * btmOld.Height
+        NewHeight = CDec(NewWidth / btmOld.Width) * btmOld.Height
         'Neues Bild return, skaliert in neuer Größe
-        Dim btmResized As New Bitmap(btmOld, NewWidth, NewHeigth)
+        Dim btmResized As New Bitmap(btmOld, NewWidth, NewHeight)
         Dim bitmapnew As Bitmap
         ' A copy is returned, because btmResized is disposed below.
         bitmapnew = New Bitmap(btmResized)
         btmOld.Dispose()
-        btmResized.Save(System.Windows.Forms.Application.StartupPath & "\" & "logodatei.bmp")
+        btmResized.Save(System.Windows.Forms.Application.StartupPath & "\logodatei.bmp")
         btmResized.Dispose()
         Return bitmapnew
 
@@ -532,7 +523,7 @@ Partial Public Class Form1
                 ButtonItem31.ShowSubItems = True
                 ButtonItem53.ShowSubItems = True
                 ' A previously saved logo takes precedence over the built-in resource.
-                If System.IO.File.Exists(System.Windows.Forms.Application.StartupPath & "\" & "logodatei.bmp") Then
+                If System.IO.File.Exists(System.Windows.Forms.Application.StartupPath & "\logodatei.bmp") Then
                     LogoIstDa()
                 Else
                     PictureBox1.Image = My.Resources.Logo
@@ -565,10 +556,10 @@ Partial Public Class Form1
 
                 ' The Text is converted implicitly to Integer. A non-numeric or empty entry throws
                 ' and ends up in the Catch below.
-                Dim newpicture As System.Drawing.Bitmap = PicResizeByWidth(OpenFileDialog1.FileName, Me.IntegerInput1.Text)
+                PicResizeByWidth(OpenFileDialog1.FileName, Me.IntegerInput1.Text)
 
                 ' PicResizeByWidth must run first, because it writes the file read here.
-                Dim bmp As Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\" & "logodatei.bmp")
+                Dim bmp As Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\logodatei.bmp")
                 ' Disposed at once, so the file is not kept locked for the next logo.
                 bmp.Dispose()
 

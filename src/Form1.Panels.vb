@@ -5,7 +5,7 @@ Partial Public Class Form1
     Inherits DevComponents.DotNetBar.OfficeForm
 
     Private Sub ButtonX7_Click(sender As Object, e As EventArgs) Handles ButtonX7.Click
-        '; QR-Code + Logo als Bilddatei speichern lassen
+        ' QR-Code + Logo als Bilddatei speichern lassen
         '---------------------------------------------------------------------------------
         ' === mit Logografik als Bild speichern ===
         Dim qrClone As Image = CType(QrCodeImgControl1.Image.Clone, Image)
@@ -15,8 +15,7 @@ Partial Public Class Form1
         Dim bmpLogo As Image = Image.FromFile(Application.StartupPath & "\logodatei.bmp")
         Dim qrImage As Image = Image.FromFile(Application.StartupPath & "\QRtemp.bmp")
 
-        Dim canvasSize As Size = New Size(qrImage.Width, qrImage.Height)
-        Dim bmpCanvas As Bitmap = New Bitmap(canvasSize.Width, canvasSize.Height)
+        Dim bmpCanvas As Bitmap = New Bitmap(qrImage.Width, qrImage.Height)
         Dim imgCanvas As Graphics = Graphics.FromImage(bmpCanvas)
         imgCanvas.DrawImage(qrImage, 0, 0)
 
@@ -24,10 +23,10 @@ Partial Public Class Form1
         ' when stored as an Integer. For a 331 px code and a 50 px logo, 165.5 - 25 = 140.5
         ' becomes 140. A logo larger than the code gives a negative offset and is clipped at the
         ' edges.
-        Dim xStr As Integer = (qrImage.Width / 2 - (bmpLogo.Width / 2))
-        Dim yStr As Integer = (qrImage.Height / 2 - (bmpLogo.Height / 2))
+        Dim xLogo As Integer = (qrImage.Width / 2 - (bmpLogo.Width / 2))
+        Dim yLogo As Integer = (qrImage.Height / 2 - (bmpLogo.Height / 2))
 
-        imgCanvas.DrawImage(bmpLogo, xStr, yStr)
+        imgCanvas.DrawImage(bmpLogo, xLogo, yLogo)
 
         ' ausgabe wählen
         Dim saveFileDialog1 As New SaveFileDialog
@@ -74,22 +73,21 @@ Partial Public Class Form1
 
     End Sub
     Private Sub ButtonX8_Click(sender As Object, e As EventArgs) Handles ButtonX8.Click
-        '; QR-Code + Logo in Zwischenablage kopieren
+        ' QR-Code + Logo in Zwischenablage kopieren
         '--------------------------------------------
         Dim qrClone As Image = CType(QrCodeImgControl1.Image.Clone, Image)
         qrClone.Save(Application.StartupPath & "\QRtemp.bmp")
         qrClone.Dispose()
         Dim bmpLogo As Image = Image.FromFile(Application.StartupPath & "\logodatei.bmp")
         Dim qrImage As Image = Image.FromFile(Application.StartupPath & "\QRtemp.bmp")
-        Dim canvasSize As Size = New Size(qrImage.Width, qrImage.Height)
-        Dim bmpCanvas As Bitmap = New Bitmap(canvasSize.Width, canvasSize.Height)
+        Dim bmpCanvas As Bitmap = New Bitmap(qrImage.Width, qrImage.Height)
         Dim imgCanvas As Graphics = Graphics.FromImage(bmpCanvas)
 
         imgCanvas.DrawImage(qrImage, 0, 0)
-        Dim xStr As Integer = (qrImage.Width / 2 - (bmpLogo.Width / 2))
-        Dim yStr As Integer = (qrImage.Height / 2 - (bmpLogo.Height / 2))
+        Dim xLogo As Integer = (qrImage.Width / 2 - (bmpLogo.Width / 2))
+        Dim yLogo As Integer = (qrImage.Height / 2 - (bmpLogo.Height / 2))
 
-        imgCanvas.DrawImage(bmpLogo, xStr, yStr)
+        imgCanvas.DrawImage(bmpLogo, xLogo, yLogo)
         imgCanvas.Dispose()
 
         ' Clearing first means the clipboard ends up holding only the bitmap.
@@ -124,8 +122,7 @@ Partial Public Class Form1
             ' OpenStreetMap text below replaces the geo: text.
             If chkGoogle.Checked = True Then
                 '1. Daten übernehmen und Longi/Lati vorbereiten
-                Dim sAdresse = txtGeoAdresse.Text
-                Dim oGeoCode As Geocode = GeocodeAdress(sAdresse)
+                Dim oGeoCode As Geocode = GeocodeAdress(txtGeoAdresse.Text)
 
                 ' Both labels hold the coordinates as text. ButtonX10 reads them later, so they
                 ' must be set before that button is enabled.
@@ -147,8 +144,7 @@ Partial Public Class Form1
 
             If chkOpenStreetMap.Checked = True Then
                 '1. Daten übernehmen und Longi/Lati vorbereiten
-                Dim sAdresse = txtGeoAdresse.Text
-                Dim oGeoCode As Geocode = GeocodeAdress(sAdresse)
+                Dim oGeoCode As Geocode = GeocodeAdress(txtGeoAdresse.Text)
 
                 lblBreitengrad.Text = oGeoCode.Latitude
                 lblLaengengrad.Text = oGeoCode.Longitude
@@ -182,7 +178,6 @@ Partial Public Class Form1
     Public Function GeocodeAdress(ByVal adrString As String, Optional ByVal delim As String = ",") As Geocode
         ' Geocodes a street address and return the latitude/longitude
         Dim oGeoCode As New Geocode
-        Dim gcadrBeg = GeocodeXMLAddress
         Select Case adrString
             ' An empty address returns Nothing instead of a Geocode. Callers must handle that
             ' case.
@@ -191,8 +186,8 @@ Partial Public Class Form1
         End Select
         ' The address is URL-encoded and each delimiter becomes "+,". With the default ",",
         ' "Hauptstr. 1,Berlin" becomes "Hauptstr.%201+,Berlin", placed between the two fixed parts.
-        Dim gcadrStrr = gcadrBeg & "+" & Replace(Uri.EscapeDataString(adrString), Uri.EscapeDataString(delim), "+,") & gcadrAdd
-        Dim xml As XDocument = XDocument.Load(gcadrStrr)
+        Dim gcadrUrl = GeocodeXMLAddress & "+" & Replace(Uri.EscapeDataString(adrString), Uri.EscapeDataString(delim), "+,") & gcadrAdd
+        Dim xml As XDocument = XDocument.Load(gcadrUrl)
         ' First throws when the response holds no "location" element, and that error reaches the
         ' caller's Catch.
         Dim loc = xml.Descendants("location").First
@@ -279,9 +274,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ButtonX12_Click(sender As Object, e As EventArgs) Handles ButtonX12.Click ' PayPal URL-Link
         ' QR-Code-Text senden
-        Dim ppBetrag As String
-        ppBetrag = txtPPBetrag.Text
-        txtPPBetrag.Text = Replace(ppBetrag, ",", ".")
+        txtPPBetrag.Text = Replace(txtPPBetrag.Text, ",", ".")
 
         ' Field values are URL-encoded into the query the same way, so the link opened here matches
         ' the one ButtonX13 puts into the code.
@@ -308,11 +301,9 @@ Partial Public Class Form1
 
     Private Sub ButtonX13_Click(sender As Object, e As EventArgs) Handles ButtonX13.Click  ' PayPal QR-Code
         ' QR-Code-Text senden
-        Dim ppBetrag As String
-        ppBetrag = txtPPBetrag.Text
         ' This is the same comma-to-dot rule as ButtonX12, so the opened link and the encoded link
         ' carry the same amount.
-        txtPPBetrag.Text = Replace(ppBetrag, ",", ".")
+        txtPPBetrag.Text = Replace(txtPPBetrag.Text, ",", ".")
         QrCodeImgControl1.Text = "https://www.paypal.com/cgi-bin/webscr" &
                                  "?business=" &
                                  Uri.EscapeDataString(txtPPAccount.Text) &

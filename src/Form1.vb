@@ -36,12 +36,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RichTextBoxEx1_TextChanged(sender As Object, e As EventArgs) Handles RichTextBoxEx1.TextChanged
-        ' El = Es = Verbleibende Zeichen
-        Dim El As Integer = 3000
+        ' Erlaubte und verbleibende Zeichen
+        Dim Erlaubt As Integer = 3000
         ' Remaining characters out of 3000. Example: 120 typed gives "120 / 2880". Above 3000 the
         ' second number turns negative, because nothing here limits input.
-        Dim Es As Integer = El - RichTextBoxEx1.TextLength
-        lblZeichen.Text = RichTextBoxEx1.TextLength & " / " & Es
+        Dim Verbleibend As Integer = Erlaubt - RichTextBoxEx1.TextLength
+        lblZeichen.Text = RichTextBoxEx1.TextLength & " / " & Verbleibend
         QrCodeImgControl1.Text = Replace(RichTextBoxEx1.Text, "ü", "ü")
 
     End Sub
@@ -342,15 +342,11 @@ Partial Public Class Form1
     Private Sub ColorCombControl1_SelectedColorChanged(sender As Object, e As EventArgs) Handles ColorCombControl1.SelectedColorChanged
         ' The brush carries the selected colour. This one paints the light modules, and
         ' ColorCombControl2 paints the dark ones.
-        Dim good1 As System.Drawing.Brush = New System.Drawing.SolidBrush(ColorCombControl1.SelectedColor)
-
-        QrCodeImgControl1.LightBrush = good1
+        QrCodeImgControl1.LightBrush = New System.Drawing.SolidBrush(ColorCombControl1.SelectedColor)
     End Sub
 
     Private Sub ColorCombControl2_SelectedColorChanged(sender As Object, e As EventArgs) Handles ColorCombControl2.SelectedColorChanged
-        Dim good2 As System.Drawing.Brush = New System.Drawing.SolidBrush(ColorCombControl2.SelectedColor)
-
-        QrCodeImgControl1.DarkBrush = good2
+        QrCodeImgControl1.DarkBrush = New System.Drawing.SolidBrush(ColorCombControl2.SelectedColor)
     End Sub
 
     Private Sub ButtonItem4_Click(sender As Object, e As EventArgs) Handles ButtonItem4.Click
