@@ -3,17 +3,17 @@ Imports System.ComponentModel
 Imports DevComponents.DotNetBar
 Public Class frmAutoUpdate
 
-    Public DownloadPfad2 As String = My.Settings.UpdateServer & "qrcc.exe"
+    Public DownloadPfad As String = My.Settings.UpdateServer & "qrcc.exe"
     Public DownloadDateiZeichen As Integer
     Public LocalFile As String
 
     Private WithEvents httpClient As WebClient
 
-    Private Sub frmAutoUpdater_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAutoUpdate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         StyleManager1.ManagerStyle = My.Settings.Aussehen
         lblOffline.Text = Application.ProductVersion
         LocalFile = Application.LocalUserAppDataPath
-        lblDownloadURL.Text = DownloadPfad2
+        lblDownloadURL.Text = DownloadPfad
         ButtonX1.Pulse() 'Animation
     End Sub
 
@@ -34,17 +34,17 @@ Public Class frmAutoUpdate
     Private Sub httpClient_DownloadProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs) Handles httpClient.DownloadProgressChanged
         ProgressBarX1.Value = e.ProgressPercentage
         Dim TotalBytes As Long = CLng(e.TotalBytesToReceive / 1024)
-        Dim BytesRecieved As Long = CLng(e.BytesReceived / 1024)
+        Dim BytesReceived As Long = CLng(e.BytesReceived / 1024)
         If TotalBytes < 1 Then
             TotalBytes = 1
         End If
-        If BytesRecieved < 1 Then
-            BytesRecieved = 1
+        If BytesReceived < 1 Then
+            BytesReceived = 1
         End If
-        lblProgress.Text = BytesRecieved.ToString() + " KB von " + TotalBytes.ToString() + " KB"
+        lblProgress.Text = BytesReceived.ToString() + " KB von " + TotalBytes.ToString() + " KB"
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         'Informationen übertragen
         lblProgress.Text = "0 KB"
@@ -55,7 +55,7 @@ Public Class frmAutoUpdate
         httpClient = New WebClient
         Button1.Enabled = False
         Try
-            httpClient.DownloadFileAsync(New Uri(DownloadPfad2), IO.Path.Combine(LocalFile, "qrcode_creator_update.exe"))
+            httpClient.DownloadFileAsync(New Uri(DownloadPfad), IO.Path.Combine(LocalFile, "qrcode_creator_update.exe"))
             lblProgress.Visible = True
             ProgressBarX1.Visible = True
         Catch ex As Exception
