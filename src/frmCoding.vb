@@ -4,16 +4,16 @@ Public Class frmCoding
     ''' ShowDialog blocks until the preview window is closed, and this dialog stays open afterwards.
     ''' </summary>
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
-        Dim X As String = RichTextBox1.Text
-        X = Replace(Replace(X, Chr(13) & Chr(10), Chr(10)), Chr(10), vbCrLf)
-        frmCodingTest.QrCodeImgControl1.Text = X
+        Dim sText As String = RichTextBox1.Text
+        sText = Replace(Replace(sText, Chr(13) & Chr(10), Chr(10)), Chr(10), vbCrLf)
+        frmCodingTest.QrCodeImgControl1.Text = sText
         frmCodingTest.ShowDialog()
     End Sub
 
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
-        Dim X As String = RichTextBox1.Text
-        X = Replace(Replace(X, Chr(13) & Chr(10), Chr(10)), Chr(10), vbCrLf)
-        Form1.QrCodeImgControl1.Text = X
+        Dim sText As String = RichTextBox1.Text
+        sText = Replace(Replace(sText, Chr(13) & Chr(10), Chr(10)), Chr(10), vbCrLf)
+        Form1.QrCodeImgControl1.Text = sText
         Me.Close()
     End Sub
 
@@ -32,16 +32,11 @@ Public Class frmCoding
     ''' colours part of "Sandra".
     ''' </summary>
     Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox1.TextChanged
-        Dim sName As New List(Of String)
+        Dim sKeywords() As String = {"alias", "and", "begin", "break", "case", "catch", "class", "def", "do", "elsif", "else", "fail", "ensure", "for", "end", "if", "in", "module", "next", "not", "or", "raise", "redo", "rescue", "retry", "return", "then", "throw", "super", "unless", "undef", "until", "when", "while", "yield", "BEGIN", "END", "Defined?", "nil", "self", "True", "False", "mailto", "a href", "strong", "meta charset", "title", "head", "body", "html", "h1", "h2", "h3", "h4", "h5", "h6", "br", "hr", "em", "sup", "del", "ins", "small", "target", "font", "style", "li", "ul", "ol", "div id", "div class", "span id", "span class", "adr", "agent", "anniversary", "bday", "caladruri", "caluri", "categories", "class", "clientpidmap", "email", "fburl", "fn", "gender", "geo", "impp", "key", "kind", "label", "lang", "logo", "mailer", "member", "n", "name", "nickname", "note", "org", "photo", "proid", "profile", "related", "rev", "role", "sort-string", "sound", "source", "tel", "tz", "uid", "url", "version", "xml", "birthplace", "deathdate", "deathplace", "expertise", "hobby", "impp", "interest", "org-directory", "__FILE__", "__LINE__"}
+        Dim sOperators() As String = {"=", "==", "+", "-", "*", "/", ">", "<", "||", ":"}
+        Dim sCommentMarks() As String = {"=begin", "=end", "#", "<!--", "-->"}
 
-        sName.Add("Select")
-        sName.Add("Insert")
-
-        Dim sSql() As String = {"alias", "and", "begin", "break", "case", "catch", "class", "def", "do", "elsif", "else", "fail", "ensure", "for", "end", "if", "in", "module", "next", "not", "or", "raise", "redo", "rescue", "retry", "return", "then", "throw", "super", "unless", "undef", "until", "when", "while", "yield", "BEGIN", "END", "Defined?", "nil", "self", "True", "False", "mailto", "a href", "strong", "meta charset", "title", "head", "body", "html", "h1", "h2", "h3", "h4", "h5", "h6", "br", "hr", "em", "sup", "del", "ins", "small", "target", "font", "style", "li", "ul", "ol", "div id", "div class", "span id", "span class", "adr", "agent", "anniversary", "bday", "caladruri", "caluri", "categories", "class", "clientpidmap", "email", "fburl", "fn", "gender", "geo", "impp", "key", "kind", "label", "lang", "logo", "mailer", "member", "n", "name", "nickname", "note", "org", "photo", "proid", "profile", "related", "rev", "role", "sort-string", "sound", "source", "tel", "tz", "uid", "url", "version", "xml", "birthplace", "deathdate", "deathplace", "expertise", "hobby", "impp", "interest", "org-directory", "__FILE__", "__LINE__"}
-        Dim sSqlOptions() As String = {"=", "==", "+", "-", "*", "/", ">", "<", "||", ":"}
-        Dim sSqlHTMLOptions() As String = {"=begin", "=end", "#", "<!--", "-->"}
-
-        Dim sSqlPName() As String = {"@", "@@", "$"}
+        Dim sVariablePrefixes() As String = {"@", "@@", "$"}
 
         If RichTextBox1.Text.Length > 0 Then
             Dim sWord As String
@@ -52,7 +47,7 @@ Public Class frmCoding
             RichTextBox1.SelectionColor = Color.White
             RichTextBox1.DeselectAll()
 
-            For Each sWord In sSqlPName
+            For Each sWord In sVariablePrefixes
                 Dim i As Integer = 0
                 While (RichTextBox1.Text.ToUpper.IndexOf(sWord.ToUpper, i) >= 0)
                     i = RichTextBox1.Text.ToUpper.IndexOf(sWord.ToUpper, i)
@@ -64,7 +59,7 @@ Public Class frmCoding
                 End While
             Next
 
-            For Each sWord In sSql
+            For Each sWord In sKeywords
                 Dim i As Integer = 0
                 While (RichTextBox1.Text.ToUpper.IndexOf(sWord.ToUpper, i) >= 0)
                     i = RichTextBox1.Text.ToUpper.IndexOf(sWord.ToUpper, i)
@@ -74,7 +69,7 @@ Public Class frmCoding
                 End While
             Next
 
-            For Each sWord In sSqlOptions
+            For Each sWord In sOperators
                 Dim i As Integer = 0
                 While (RichTextBox1.Text.ToUpper.IndexOf(sWord.ToUpper, i) >= 0)
                     i = RichTextBox1.Text.ToUpper.IndexOf(sWord.ToUpper, i)
@@ -87,7 +82,7 @@ Public Class frmCoding
 
             ' This pass runs last, so "=begin" and "<!--" end up green over the yellow that the
             ' operator pass gave "=", "<" and "-".
-            For Each sWord In sSqlHTMLOptions
+            For Each sWord In sCommentMarks
                 Dim i As Integer = 0
                 While (RichTextBox1.Text.ToUpper.IndexOf(sWord.ToUpper, i) >= 0)
                     i = RichTextBox1.Text.ToUpper.IndexOf(sWord.ToUpper, i)
